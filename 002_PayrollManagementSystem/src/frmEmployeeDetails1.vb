@@ -215,7 +215,7 @@ Public Class frmEmployeeDetails1
     Private Sub btnAddmoredetails_Click(sender As Object, e As EventArgs) Handles btnAddmoredetails.Click
 
         With frmMoreUserDetails
-            .MdiParent = frmMDIParent
+            .MdiParent = Me.MdiParent
             .Show()
             .txtEmpID.Text = txtEmpID.Text
         End With

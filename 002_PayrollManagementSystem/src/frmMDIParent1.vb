@@ -46,11 +46,11 @@ Public Class frmMDIParent1
     End Sub
 
     Private Sub btnEmployee_Click(sender As Object, e As EventArgs) Handles btnEmployee.Click
-        ' frmEmployeeDetails is the VB default instance, so every click reuses the same window. If
+        ' frmEmployeeDetails1 is the VB default instance, so every click reuses the same window. If
         ' it was closed, the next access creates a fresh one. Setting MdiParent again on an open
         ' window has no further effect.
-        frmEmployeeDetails.MdiParent = Me
-        frmEmployeeDetails.Show()
+        frmEmployeeDetails1.MdiParent = Me
+        frmEmployeeDetails1.Show()
     End Sub
 
     Private Sub frmMDIParent_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -61,8 +61,8 @@ Public Class frmMDIParent1
     End Sub
 
     Private Sub btnShift_Click(sender As Object, e As EventArgs) Handles btnShift.Click
-        frmWorkingHours.MdiParent = Me
-        frmWorkingHours.Show()
+        frmWorkingHours1.MdiParent = Me
+        frmWorkingHours1.Show()
     End Sub
 
     Private Sub btnList_Click(sender As Object, e As EventArgs) Handles btnList.Click
@@ -71,13 +71,13 @@ Public Class frmMDIParent1
     End Sub
 
     Private Sub btnCompany_Click(sender As Object, e As EventArgs) Handles btnCompany.Click
-        frmCompanyProfile.MdiParent = Me
-        frmCompanyProfile.Show()
+        frmCompanyProfile1.MdiParent = Me
+        frmCompanyProfile1.Show()
     End Sub
 
     Private Sub btnOvertime_Click(sender As Object, e As EventArgs) Handles btnOvertime.Click
-        frmOvertime.MdiParent = Me
-        frmOvertime.Show()
+        frmOvertime1.MdiParent = Me
+        frmOvertime1.Show()
     End Sub
 
     Private Sub btnDeduction_Click(sender As Object, e As EventArgs) Handles btnDeduction.Click
@@ -105,28 +105,28 @@ Public Class frmMDIParent1
     ''' shared window.
     ''' </summary>
     Private Sub CompanyDetailsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CompanyDetailsToolStripMenuItem.Click
-        frmCompanyProfile.MdiParent = Me
-        frmCompanyProfile.Show()
+        frmCompanyProfile1.MdiParent = Me
+        frmCompanyProfile1.Show()
     End Sub
 
     Private Sub ShiftManagementToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShiftManagementToolStripMenuItem.Click
-        frmWorkingHours.MdiParent = Me
-        frmWorkingHours.Show()
+        frmWorkingHours1.MdiParent = Me
+        frmWorkingHours1.Show()
     End Sub
 
     Private Sub DepartmentInformationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DepartmentInformationToolStripMenuItem.Click
-        frmDepartment.MdiParent = Me
-        frmDepartment.Show()
+        frmDepartment1.MdiParent = Me
+        frmDepartment1.Show()
     End Sub
 
     Private Sub DesignationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DesignationToolStripMenuItem.Click
-        frmDesignation.MdiParent = Me
-        frmDesignation.Show()
+        frmDesignation1.MdiParent = Me
+        frmDesignation1.Show()
     End Sub
 
     Private Sub EmployeeDetailsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EmployeeDetailsToolStripMenuItem.Click
-        frmEmployeeDetails.MdiParent = Me
-        frmEmployeeDetails.Show()
+        frmEmployeeDetails1.MdiParent = Me
+        frmEmployeeDetails1.Show()
     End Sub
 
     Private Sub EmployeeListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EmployeeListToolStripMenuItem.Click
@@ -140,8 +140,8 @@ Public Class frmMDIParent1
     End Sub
 
     Private Sub OvertimeEarningsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OvertimeEarningsToolStripMenuItem.Click
-        frmOvertime.MdiParent = Me
-        frmOvertime.Show()
+        frmOvertime1.MdiParent = Me
+        frmOvertime1.Show()
     End Sub
 
     Private Sub AllowancesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AllowancesToolStripMenuItem.Click
@@ -160,8 +160,8 @@ Public Class frmMDIParent1
     End Sub
 
     Private Sub OptionsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OptionsToolStripMenuItem.Click
-        frmApplicationUser.MdiParent = Me
-        frmApplicationUser.Show()
+        frmApplicationUser1.MdiParent = Me
+        frmApplicationUser1.Show()
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
@@ -203,8 +203,8 @@ Public Class frmMDIParent1
     End Sub
 
     Private Sub ListOfOvertimeEarningsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ListOfOvertimeEarningsToolStripMenuItem.Click
-        frmListOfOvertimeEarnings.MdiParent = Me
-        frmListOfOvertimeEarnings.Show()
+        frmListOfOvertimeEarnings1.MdiParent = Me
+        frmListOfOvertimeEarnings1.Show()
     End Sub
 
     ''' <summary>
@@ -222,26 +222,26 @@ Public Class frmMDIParent1
     End Sub
 
     Private Sub AttendanceCardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AttendanceCardToolStripMenuItem.Click
-        frmAttendanceCard.MdiParent = Me
-        frmAttendanceCard.Show()
+        frmAttendanceCard1.MdiParent = Me
+        frmAttendanceCard1.Show()
     End Sub
 
     Private Sub AttendanceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AttendanceToolStripMenuItem.Click
-        frmManualAttendance.MdiParent = Me
-        frmManualAttendance.Show()
+        frmManualAttendance1.MdiParent = Me
+        frmManualAttendance1.Show()
     End Sub
 
     Private Sub AttendanceListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AttendanceListToolStripMenuItem.Click
-        frmAttendanceList.MdiParent = Me
-        frmAttendanceList.Show()
+        frmAttendanceList1.MdiParent = Me
+        frmAttendanceList1.Show()
     End Sub
 
     ''' <summary>
     ''' Same form as the Attendance menu item, so both reach one window.
     ''' </summary>
     Private Sub btnAttendance_Click(sender As Object, e As EventArgs) Handles btnAttendance.Click
-        frmManualAttendance.MdiParent = Me
-        frmManualAttendance.Show()
+        frmManualAttendance1.MdiParent = Me
+        frmManualAttendance1.Show()
     End Sub
 
     Private Sub ListOfEmployeesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ListOfEmployeesToolStripMenuItem.Click
@@ -268,13 +268,13 @@ Public Class frmMDIParent1
     End Sub
 
     Private Sub btnPayroll_Click(sender As Object, e As EventArgs) Handles btnPayroll.Click
-        frmPayroll.MdiParent = Me
-        frmPayroll.Show()
+        frmPayroll1.MdiParent = Me
+        frmPayroll1.Show()
     End Sub
 
     Private Sub btnPayslip_Click(sender As Object, e As EventArgs) Handles btnPayslip.Click
-        frmPayslip.MdiParent = Me
-        frmPayslip.Show()
+        frmPayslip1.MdiParent = Me
+        frmPayslip1.Show()
     End Sub
 
     Private Sub ChangePasswordToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChangePasswordToolStripMenuItem.Click

@@ -1,0 +1,81 @@
+Imports System.Security.Cryptography
+Imports System.Text
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' The database connection of the whole program and the helpers that the screens share.
+''' </summary>
+Public Module dbUtilities
+    Public CnString As String
+    Public sqlDT As New DataTable
+
+    Private ReadOnly SalaryKey As Byte() = SHA256.Create().ComputeHash(Encoding.UTF8.GetBytes("PayrollManagementSystem.BasicSalary"))
+
+    Public Sub InitializeDatabaseConnection()
+        With My.Settings
+            CnString = "server=" & .Server & ";port=" & .Port & ";database=" & .Database & ";user id=" & .UserName &
+                ";password=" & .Password & ";SslMode=None;Allow Zero Datetime=True;Convert Zero Datetime=True;CharSet=utf8mb4"
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Runs any statement and leaves the rows it returns in sqlDT. Values are bound to @p0, @p1, … in order.
+    ''' </summary>
+    Public Sub ExecuteSQLQuery(ByVal SQLQuery As String, ParamArray values() As Object)
+        Dim table As New DataTable
+        Using cn As New MySqlConnection(CnString), cm As New MySqlCommand(SQLQuery, cn)
+            For i As Integer = 0 To values.Length - 1
+                cm.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
+            Next
+            Using da As New MySqlDataAdapter(cm)
+                da.Fill(table)
+            End Using
+        End Using
+        sqlDT = table
+    End Sub
+
+    Public Sub FillDataComboBox(ByVal SQLQuery As String, ByVal ValueMember As String, ByVal DisplayMember As String, ByVal combo As ComboBox)
+        ExecuteSQLQuery(SQLQuery)
+        combo.DataSource = Nothing
+        combo.ValueMember = ValueMember
+        combo.DisplayMember = DisplayMember
+        combo.DataSource = sqlDT
+        combo.SelectedIndex = -1
+    End Sub
+
+    Public Function str_repl(ByVal value As String) As String
+        Return value.Replace("\", "\\").Replace("'", "''")
+    End Function
+
+    Public Function num_fltr(ByVal value As Object) As Double
+        If IsNumeric(value) Then Return CDbl(value)
+        Return 0
+    End Function
+
+    Public Function Encrypt(ByVal plainText As String) As String
+        Using aes As Aes = Aes.Create()
+            aes.Key = SalaryKey
+            aes.GenerateIV()
+            Dim data As Byte() = Encoding.UTF8.GetBytes(plainText)
+            Dim cipher As Byte() = aes.CreateEncryptor().TransformFinalBlock(data, 0, data.Length)
+            Return Convert.ToBase64String(aes.IV.Concat(cipher).ToArray())
+        End Using
+    End Function
+
+    Public Function Decrypt(ByVal cipherText As String) As String
+        Dim data As Byte() = Convert.FromBase64String(cipherText)
+        Using aes As Aes = Aes.Create()
+            aes.Key = SalaryKey
+            aes.IV = data.Take(16).ToArray()
+            Return Encoding.UTF8.GetString(aes.CreateDecryptor().TransformFinalBlock(data, 16, data.Length - 16))
+        End Using
+    End Function
+
+    Public Function Base64Encode(ByVal plainText As String) As String
+        Return Convert.ToBase64String(Encoding.UTF8.GetBytes(plainText))
+    End Function
+
+    Public Function Base64Decode(ByVal encodedText As String) As String
+        Return Encoding.UTF8.GetString(Convert.FromBase64String(encodedText))
+    End Function
+End Module

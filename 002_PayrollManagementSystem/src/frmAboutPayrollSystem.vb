@@ -1,0 +1,3 @@
+Public Class frmAboutPayrollSystem
+    Inherits Form
+End Class

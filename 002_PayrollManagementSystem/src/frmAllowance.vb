@@ -1,0 +1,3 @@
+Public Class frmAllowance
+    Inherits Form
+End Class

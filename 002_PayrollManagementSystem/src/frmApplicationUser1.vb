@@ -1,0 +1,3 @@
+Public Class frmApplicationUser1
+    Inherits Form
+End Class

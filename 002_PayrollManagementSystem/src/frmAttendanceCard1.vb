@@ -1,0 +1,3 @@
+Public Class frmAttendanceCard1
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmAttendanceList1
+    Inherits Form
+End Class

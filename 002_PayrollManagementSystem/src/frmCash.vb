@@ -1,0 +1,3 @@
+Public Class frmCash
+    Inherits Form
+End Class

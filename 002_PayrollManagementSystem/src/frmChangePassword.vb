@@ -1,0 +1,3 @@
+Public Class frmChangePassword
+    Inherits Form
+End Class

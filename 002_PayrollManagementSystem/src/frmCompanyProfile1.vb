@@ -1,0 +1,3 @@
+Public Class frmCompanyProfile1
+    Inherits Form
+End Class

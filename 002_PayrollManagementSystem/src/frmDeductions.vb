@@ -1,0 +1,3 @@
+Public Class frmDeductions
+    Inherits Form
+End Class

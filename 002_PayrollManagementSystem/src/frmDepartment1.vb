@@ -1,0 +1,3 @@
+Public Class frmDepartment1
+    Inherits Form
+End Class

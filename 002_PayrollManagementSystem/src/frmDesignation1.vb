@@ -1,0 +1,3 @@
+Public Class frmDesignation1
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmEmployeeList
+    Inherits Form
+End Class

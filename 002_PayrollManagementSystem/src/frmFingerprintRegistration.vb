@@ -1,0 +1,3 @@
+Public Class frmFingerprintRegistration
+    Inherits Form
+End Class

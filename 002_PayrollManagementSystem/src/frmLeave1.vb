@@ -1,0 +1,3 @@
+Public Class frmLeave1
+    Inherits Form
+End Class

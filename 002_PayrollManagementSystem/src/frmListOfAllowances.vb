@@ -1,0 +1,3 @@
+Public Class frmListOfAllowances
+    Inherits Form
+End Class

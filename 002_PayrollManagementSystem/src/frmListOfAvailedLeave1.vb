@@ -1,0 +1,3 @@
+Public Class frmListOfAvailedLeave1
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmListOfCashAdvance
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmListOfDeductions
+    Inherits Form
+End Class

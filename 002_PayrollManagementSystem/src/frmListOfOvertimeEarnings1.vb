@@ -1,0 +1,3 @@
+Public Class frmListOfOvertimeEarnings1
+    Inherits Form
+End Class

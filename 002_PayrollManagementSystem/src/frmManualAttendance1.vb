@@ -1,0 +1,3 @@
+Public Class frmManualAttendance1
+    Inherits Form
+End Class

@@ -1,0 +1,4 @@
+Public Class frmMoreUserDetails
+    Inherits Form
+    Friend WithEvents txtEmpID As New TextBox
+End Class

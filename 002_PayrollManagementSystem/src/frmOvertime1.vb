@@ -1,0 +1,3 @@
+Public Class frmOvertime1
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmPayroll1
+    Inherits Form
+End Class

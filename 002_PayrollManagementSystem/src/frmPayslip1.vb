@@ -1,0 +1,3 @@
+Public Class frmPayslip1
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmReportAllowances
+    Inherits Form
+End Class

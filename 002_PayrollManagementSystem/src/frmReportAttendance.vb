@@ -1,0 +1,3 @@
+Public Class frmReportAttendance
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmReportListOfEmployees
+    Inherits Form
+End Class

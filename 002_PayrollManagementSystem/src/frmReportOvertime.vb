@@ -1,0 +1,3 @@
+Public Class frmReportOvertime
+    Inherits Form
+End Class

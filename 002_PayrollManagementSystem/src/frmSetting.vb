@@ -1,0 +1,3 @@
+Public Class frmSetting
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class frmWorkingHours1
+    Inherits Form
+End Class
