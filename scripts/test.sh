@@ -13,12 +13,13 @@ fi
 dotnet build tests/PayrollManagementSystem.Tests.vbproj -nologo -v q
 export MONO_IOMAP=all
 RUNNER="$(ls -d ${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)"
+LOG="$(mktemp)"
 set +e
-mono "$RUNNER" tests/bin/Debug/net48/PayrollManagementSystem.Tests.dll -noshadow -noappdomain "$@" | tee /tmp/payroll-tests.log
+mono "$RUNNER" tests/bin/Debug/net48/PayrollManagementSystem.Tests.dll -noshadow -noappdomain "$@" | tee "$LOG"
 rc=${PIPESTATUS[0]}
 set -e
-total=$(grep -oP 'Total: \K[0-9]+' /tmp/payroll-tests.log | tail -1)
-failed=$(grep -oP 'Failed: \K[0-9]+' /tmp/payroll-tests.log | tail -1)
-skipped=$(grep -oP 'Skipped: \K[0-9]+' /tmp/payroll-tests.log | tail -1)
+total=$(grep -oP 'Total: \K[0-9]+' "$LOG" | tail -1)
+failed=$(grep -oP 'Failed: \K[0-9]+' "$LOG" | tail -1)
+skipped=$(grep -oP 'Skipped: \K[0-9]+' "$LOG" | tail -1)
 echo "$(( ${total:-0} - ${failed:-0} - ${skipped:-0} )) passed, ${failed:-0} failed, ${skipped:-0} skipped"
 exit $rc
