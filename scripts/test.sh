@@ -19,7 +19,8 @@ mono "$RUNNER" tests/bin/Debug/net48/PayrollManagementSystem.Tests.dll -noshadow
 rc=${PIPESTATUS[0]}
 set -e
 total=$(grep -oP 'Total: \K[0-9]+' "$LOG" | tail -1)
-failed=$(grep -oP 'Failed: \K[0-9]+' "$LOG" | tail -1)
+errors=$(grep -oP 'Errors: \K[0-9]+' "$LOG" | tail -1)
+failed=$(( $(grep -oP 'Failed: \K[0-9]+' "$LOG" | tail -1) + ${errors:-0} ))
 skipped=$(grep -oP 'Skipped: \K[0-9]+' "$LOG" | tail -1)
 echo "$(( ${total:-0} - ${failed:-0} - ${skipped:-0} )) passed, ${failed:-0} failed, ${skipped:-0} skipped"
 exit $rc
