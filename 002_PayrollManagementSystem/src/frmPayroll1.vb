@@ -1,6 +1,5 @@
 Public Class frmPayroll1
     Private Sub frmPayroll1_Load(sender As Object, e As EventArgs) Handles Me.Load
-        dbUtilities.FillDataComboBox("SELECT EMPLOYEE_ID, CONCAT(EMP_CODE, ' - ', EmployeesName) AS Employee FROM Employee_Information ORDER BY EmployeesName", "EMPLOYEE_ID", "Employee", cmbEmployee)
         btnReset.PerformClick()
     End Sub
 
@@ -26,7 +25,8 @@ Public Class frmPayroll1
             & " (SELECT COUNT(DISTINCT AttendanceDate) FROM Attendance" & period.Replace("EnrollDate", "AttendanceDate") & " AS PresentDays",
             cmbEmployee.SelectedValue, dtpFrom.Value.Date, dtpTo.Value.Date)
         Dim row As DataRow = dbUtilities.sqlDT.Rows(0)
-        txtBasicSalary.Text = dbUtilities.Decrypt(dbUtilities.Base64Decode(row("BasicSalary")))
+        ' An employee stored without a salary (the column allows NULL) is paid no basic salary.
+        txtBasicSalary.Text = If(IsDBNull(row("BasicSalary")), "0", dbUtilities.Decrypt(dbUtilities.Base64Decode(row("BasicSalary"))))
         txtOvertime.Text = row("Overtime")
         txtAllowances.Text = row("Allowances")
         txtDeduction.Text = row("Deduction")
@@ -53,7 +53,7 @@ Public Class frmPayroll1
     End Sub
 
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
-        cmbEmployee.SelectedIndex = -1
+        dbUtilities.FillDataComboBox("SELECT EMPLOYEE_ID, CONCAT(EMP_CODE, ' - ', EmployeesName) AS Employee FROM Employee_Information ORDER BY EmployeesName", "EMPLOYEE_ID", "Employee", cmbEmployee)
         dtpFrom.Value = New Date(Today.Year, Today.Month, 1)
         dtpTo.Value = Today
         dtpSalaryDate.Value = Today

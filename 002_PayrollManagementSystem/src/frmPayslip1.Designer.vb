@@ -38,13 +38,13 @@ Partial Class frmPayslip1
         '
         Me.cmbPayroll.Location = New System.Drawing.Point(90, 20)
         Me.cmbPayroll.Name = "cmbPayroll"
-        Me.cmbPayroll.Size = New System.Drawing.Size(500, 21)
+        Me.cmbPayroll.Size = New System.Drawing.Size(420, 21)
         Me.cmbPayroll.TabIndex = 0
         Me.cmbPayroll.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         '
         'btnShow
         '
-        Me.btnShow.Location = New System.Drawing.Point(610, 18)
+        Me.btnShow.Location = New System.Drawing.Point(530, 18)
         Me.btnShow.Name = "btnShow"
         Me.btnShow.Size = New System.Drawing.Size(90, 25)
         Me.btnShow.TabIndex = 1
@@ -52,7 +52,7 @@ Partial Class frmPayslip1
         '
         'btnClose
         '
-        Me.btnClose.Location = New System.Drawing.Point(710, 18)
+        Me.btnClose.Location = New System.Drawing.Point(630, 18)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(90, 25)
         Me.btnClose.TabIndex = 2
@@ -62,7 +62,7 @@ Partial Class frmPayslip1
         '
         Me.DataGridView1.Location = New System.Drawing.Point(20, 55)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(860, 130)
+        Me.DataGridView1.Size = New System.Drawing.Size(760, 130)
         Me.DataGridView1.TabIndex = 3
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ReadOnly = True
@@ -74,7 +74,7 @@ Partial Class frmPayslip1
         '
         'frmPayslip1
         '
-        Me.ClientSize = New System.Drawing.Size(900, 200)
+        Me.ClientSize = New System.Drawing.Size(800, 200)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.cmbPayroll)
         Me.Controls.Add(Me.btnShow)

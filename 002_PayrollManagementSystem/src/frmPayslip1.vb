@@ -3,7 +3,7 @@ Public Class frmPayslip1
     Dim ds As New dsPayroll()
 
     Private Sub frmPayslip1_Load(sender As Object, e As EventArgs) Handles Me.Load
-        dbUtilities.FillDataComboBox("SELECT p.PAYROLL_ID, CONCAT(e.EMP_CODE, ' - ', e.EmployeesName, ' (', p.SalaryDateFrom, ' to ', p.SalaryDateTo, ')') AS Payslip" _
+        dbUtilities.FillDataComboBox("SELECT p.PAYROLL_ID, CONCAT('#', p.PAYROLL_ID, ' ', e.EMP_CODE, ' - ', e.EmployeesName, ' (', p.SalaryDateFrom, ' to ', p.SalaryDateTo, ')') AS Payslip" _
             & " FROM Payroll p JOIN Employee_Information e ON e.EMPLOYEE_ID = p.EMPLOYEE_ID ORDER BY p.PAYROLL_ID DESC", "PAYROLL_ID", "Payslip", cmbPayroll)
         DataGridView1.DataSource = ds.SalarySlip
     End Sub

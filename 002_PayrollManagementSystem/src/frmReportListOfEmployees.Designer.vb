@@ -25,7 +25,7 @@ Partial Class frmReportListOfEmployees
         '
         Me.DataGridView1.Location = New System.Drawing.Point(20, 20)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(860, 400)
+        Me.DataGridView1.Size = New System.Drawing.Size(760, 320)
         Me.DataGridView1.TabIndex = 0
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ReadOnly = True
@@ -33,7 +33,7 @@ Partial Class frmReportListOfEmployees
         '
         'frmReportListOfEmployees
         '
-        Me.ClientSize = New System.Drawing.Size(900, 440)
+        Me.ClientSize = New System.Drawing.Size(800, 360)
         Me.Controls.Add(Me.DataGridView1)
         Me.Name = "frmReportListOfEmployees"
         Me.Text = "List of Employees"

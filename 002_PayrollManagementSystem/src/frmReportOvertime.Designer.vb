@@ -68,7 +68,7 @@ Partial Class frmReportOvertime
         '
         Me.DataGridView1.Location = New System.Drawing.Point(20, 55)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(860, 365)
+        Me.DataGridView1.Size = New System.Drawing.Size(760, 285)
         Me.DataGridView1.TabIndex = 3
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ReadOnly = True
@@ -76,7 +76,7 @@ Partial Class frmReportOvertime
         '
         'frmReportOvertime
         '
-        Me.ClientSize = New System.Drawing.Size(900, 440)
+        Me.ClientSize = New System.Drawing.Size(800, 360)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.dtpFrom)
         Me.Controls.Add(Me.Label2)
