@@ -25,8 +25,7 @@ Public Class frmPayroll1
             & " (SELECT COUNT(DISTINCT AttendanceDate) FROM Attendance" & period.Replace("EnrollDate", "AttendanceDate") & " AS PresentDays",
             cmbEmployee.SelectedValue, dtpFrom.Value.Date, dtpTo.Value.Date)
         Dim row As DataRow = dbUtilities.sqlDT.Rows(0)
-        ' An employee stored without a salary (the column allows NULL) is paid no basic salary.
-        txtBasicSalary.Text = If(IsDBNull(row("BasicSalary")), "0", dbUtilities.Decrypt(dbUtilities.Base64Decode(row("BasicSalary"))))
+        txtBasicSalary.Text = dbUtilities.Decrypt(dbUtilities.Base64Decode(row("BasicSalary")))
         txtOvertime.Text = row("Overtime")
         txtAllowances.Text = row("Allowances")
         txtDeduction.Text = row("Deduction")
