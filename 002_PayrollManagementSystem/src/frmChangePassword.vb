@@ -1,3 +1,36 @@
+''' <summary>
+''' Changes the password of the signed-in user: the one whose user name stays in the hidden sign-in window.
+''' </summary>
 Public Class frmChangePassword
-    Inherits Form
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+        ErrorProvider1.Clear()
+        If txtCurrentPassword.Text = "" Or txtNewPassword.Text = "" Or txtConfirmPassword.Text = "" Then
+            ErrorProvider1.SetError(txtCurrentPassword, "Mandatory field.")
+            ErrorProvider1.SetError(txtNewPassword, "Mandatory field.")
+            ErrorProvider1.SetError(txtConfirmPassword, "Mandatory field.")
+            Exit Sub
+        End If
+        Dim userName As String = frmLogIn.txtUserName.Text
+        dbUtilities.ExecuteSQLQuery("SELECT USER_ID FROM ApplicationUser WHERE User_Name = @p0 AND Password = @p1", userName, txtCurrentPassword.Text)
+        If dbUtilities.sqlDT.Rows.Count = 0 Then
+            MsgBox("The current password is not correct.", vbOKOnly + vbExclamation, "Change Password")
+        ElseIf txtNewPassword.Text <> txtConfirmPassword.Text Then
+            MsgBox("The new password and its confirmation differ.", vbOKOnly + vbExclamation, "Change Password")
+        Else
+            dbUtilities.ExecuteSQLQuery("UPDATE ApplicationUser SET Password = @p0 WHERE USER_ID = @p1", txtNewPassword.Text, dbUtilities.sqlDT.Rows(0)("USER_ID"))
+            btnReset.PerformClick()
+            MsgBox("Password has been changed successfully.", vbOKOnly + vbInformation, "Information")
+        End If
+    End Sub
+
+    Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
+        txtCurrentPassword.Text = ""
+        txtNewPassword.Text = ""
+        txtConfirmPassword.Text = ""
+        ErrorProvider1.Clear()
+    End Sub
+
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
 End Class
