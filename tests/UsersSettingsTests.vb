@@ -55,6 +55,7 @@ Public Class UsersSettingsTests
         form.txtPassword.Text = "pw"
         Assert.Null(AnswerMsgBox(Sub() form.btnSave.PerformClick()))
         Assert.Equal("Mandatory field.", form.ErrorProvider1.GetError(form.cmbUserType))
+        Assert.Equal("", form.ErrorProvider1.GetError(form.txtFullName))
         Assert.Equal(1, Query("SELECT * FROM ApplicationUser").Rows.Count)
     End Sub
 
@@ -137,6 +138,7 @@ Public Class UsersSettingsTests
         form.txtDatabase.Text = ""
         Assert.Null(AnswerMsgBox(Sub() form.btnSave.PerformClick()))
         Assert.Equal("Mandatory field.", form.ErrorProvider1.GetError(form.txtDatabase))
+        Assert.Equal("", form.ErrorProvider1.GetError(form.txtServer))
         Assert.Equal(database, MySettings.Default.Database)
     End Sub
 

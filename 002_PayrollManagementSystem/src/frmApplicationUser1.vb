@@ -5,13 +5,11 @@ Public Class frmApplicationUser1
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ErrorProvider1.Clear()
-        If txtFullName.Text = "" Or txtUserName.Text = "" Or txtPassword.Text = "" Or cmbUserType.SelectedIndex = -1 Then
-            ErrorProvider1.SetError(txtFullName, "Mandatory field.")
-            ErrorProvider1.SetError(txtUserName, "Mandatory field.")
-            ErrorProvider1.SetError(txtPassword, "Mandatory field.")
-            ErrorProvider1.SetError(cmbUserType, "Mandatory field.")
-            Exit Sub
-        End If
+        Dim missing = New Control() {txtFullName, txtUserName, txtPassword, cmbUserType}.Where(Function(box) box.Text = "").ToList()
+        For Each box As Control In missing
+            ErrorProvider1.SetError(box, "Mandatory field.")
+        Next
+        If missing.Count > 0 Then Exit Sub
         If btnSave.Text = "SAVE" Then
             dbUtilities.ExecuteSQLQuery("INSERT INTO ApplicationUser (Full_Name, User_Name, Password, Email, UserType) VALUES (@p0, @p1, @p2, @p3, @p4)",
                                         txtFullName.Text, txtUserName.Text, txtPassword.Text, txtEmail.Text, cmbUserType.Text)

@@ -4,12 +4,11 @@
 Public Class frmChangePassword
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ErrorProvider1.Clear()
-        If txtCurrentPassword.Text = "" Or txtNewPassword.Text = "" Or txtConfirmPassword.Text = "" Then
-            ErrorProvider1.SetError(txtCurrentPassword, "Mandatory field.")
-            ErrorProvider1.SetError(txtNewPassword, "Mandatory field.")
-            ErrorProvider1.SetError(txtConfirmPassword, "Mandatory field.")
-            Exit Sub
-        End If
+        Dim missing = {txtCurrentPassword, txtNewPassword, txtConfirmPassword}.Where(Function(box) box.Text = "").ToList()
+        For Each box As Control In missing
+            ErrorProvider1.SetError(box, "Mandatory field.")
+        Next
+        If missing.Count > 0 Then Exit Sub
         Dim userName As String = frmLogIn.txtUserName.Text
         dbUtilities.ExecuteSQLQuery("SELECT USER_ID FROM ApplicationUser WHERE User_Name = @p0 AND Password = @p1", userName, txtCurrentPassword.Text)
         If dbUtilities.sqlDT.Rows.Count = 0 Then

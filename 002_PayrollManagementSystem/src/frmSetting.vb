@@ -8,13 +8,11 @@ Public Class frmSetting
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ErrorProvider1.Clear()
-        If txtServer.Text = "" Or txtPort.Text = "" Or txtDatabase.Text = "" Or txtUserName.Text = "" Then
-            ErrorProvider1.SetError(txtServer, "Mandatory field.")
-            ErrorProvider1.SetError(txtPort, "Mandatory field.")
-            ErrorProvider1.SetError(txtDatabase, "Mandatory field.")
-            ErrorProvider1.SetError(txtUserName, "Mandatory field.")
-            Exit Sub
-        End If
+        Dim missing = {txtServer, txtPort, txtDatabase, txtUserName}.Where(Function(box) box.Text = "").ToList()
+        For Each box As Control In missing
+            ErrorProvider1.SetError(box, "Mandatory field.")
+        Next
+        If missing.Count > 0 Then Exit Sub
         My.Settings.Server = txtServer.Text
         My.Settings.Port = txtPort.Text
         My.Settings.Database = txtDatabase.Text
