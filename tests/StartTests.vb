@@ -113,6 +113,7 @@ Public Class StartTests
         Forms.frmMDIParent.BarButtonItem4.PerformClick()
         Assert.Empty(Forms.frmMDIParent.MdiChildren)
         Forms.frmMDIParent.Close()
+        Assert.True(Forms.frmLogIn.Visible)
         Program.Classic = True
         SignIn("admin", "admin")
         Forms.frmMDIParent1.btnEmployee.PerformClick()
