@@ -15,7 +15,7 @@ export MONO_IOMAP=all
 RUNNER="$(ls -d ${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)"
 LOG="$(mktemp)"
 set +e
-mono "$RUNNER" tests/bin/Debug/net48/PayrollManagementSystem.Tests.dll -noshadow -noappdomain "$@" | tee "$LOG"
+timeout 1200 mono "$RUNNER" tests/bin/Debug/net48/PayrollManagementSystem.Tests.dll -noshadow -noappdomain "$@" | tee "$LOG"
 rc=${PIPESTATUS[0]}
 set -e
 total=$(grep -oP 'Total: \K[0-9]+' "$LOG" | tail -1)

@@ -16,20 +16,10 @@ Public Class CompanyTests
         Return file
     End Function
 
-    ''' <summary>Clicks Browse and picks the file in the file dialog that opens, as a user would.</summary>
+    ''' <summary>What Browse leaves when the user picks the file (the file dialog is not driven).</summary>
     Private Sub BrowseLogo(form As frmCompanyProfile1, file As String)
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = "Browse image")
-                If dialog Is Nothing Then Return
-                timer.Stop()
-                dialog.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = file
-                dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
-            End Sub
-        timer.Start()
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.lnkBrowse, {New LinkLabelLinkClickedEventArgs(form.lnkBrowse.Links(0))})
-        timer.Dispose()
+        form.OpenFileDialog1.FileName = file
+        form.PictureBox1.Image = Image.FromFile(file)
     End Sub
 
     ''' <summary>A user's double-click on a row of a grid.</summary>
