@@ -101,7 +101,7 @@ Public Class EmployeeScreensTests
         OpenForm(Of frmEmployeeDetails1)().btnAddmoredetails.PerformClick()
         Dim more = OpenForm(Of frmMoreUserDetails)()
         more.txtQIDNumber.Text = "Q-1"
-        Assert.Equal("No employee selected. Save or open the employee first.", AnswerMsgBox(Sub() more.btnSave.PerformClick()))
+        Assert.Equal("No employee selected. Open the employee from the Employee List first.", AnswerMsgBox(Sub() more.btnSave.PerformClick()))
         more.txtEmpID.Text = AddEmployee("E4", "Eve").ToString()
         Assert.Null(AnswerMsgBox(Sub() more.btnSave.PerformClick()))
         Assert.Equal("Mandatory field.", more.ErrorProvider1.GetError(more.txtQIDNumber))

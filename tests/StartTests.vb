@@ -35,6 +35,27 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub PasswordMustMatchInCaseAndTrailingSpaces()
+        Assert.Equal("Invalid user name or password.", SignIn("admin", "ADMIN"))
+        Assert.Equal("Invalid user name or password.", SignIn("admin", "admin "))
+        Assert.True(Forms.frmLogIn.Visible)
+        Assert.Null(SignIn("admin", "admin"))
+        Assert.True(Forms.frmMDIParent.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub RibbonLogOutReturnsToSignInAndSignsInAgain()
+        SignIn("admin", "admin")
+        Forms.frmMDIParent.LogOut.PerformClick()
+        Pump()
+        Assert.True(Forms.frmLogIn.Visible)
+        Assert.Empty(Application.OpenForms.OfType(Of frmMDIParent))
+        Assert.Null(SignIn("admin", "admin"))
+        Assert.True(Forms.frmMDIParent.Visible)
+        Assert.Equal("Welcome Admin", Forms.frmMDIParent.BarStaticItem1.Caption)
+    End Sub
+
+    <Fact>
     Public Sub AdminIsNotifiedOfQidsExpiringWithin30Days()
         Query("INSERT INTO Employee_Information (EMP_CODE, EmployeesName) VALUES ('E1', 'Soon Expiring'), ('E2', 'Later Expiring')")
         Query("INSERT INTO qid (EMPLOYEE_ID, QIDNumber, QIDExpiry) VALUES (1, 'Q1', @p0), (2, 'Q2', @p1)", Today.AddDays(10), Today.AddDays(60))
@@ -110,6 +131,7 @@ Public Class StartTests
     Public Sub CloseAllWindowsClosesEveryChildInBothWindows()
         SignIn("admin", "admin")
         Forms.frmMDIParent.BarButtonItem1.PerformClick()
+        Assert.Single(Forms.frmMDIParent.MdiChildren)
         Forms.frmMDIParent.BarButtonItem4.PerformClick()
         Assert.Empty(Forms.frmMDIParent.MdiChildren)
         Forms.frmMDIParent.Close()

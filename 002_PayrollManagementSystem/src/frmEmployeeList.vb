@@ -30,6 +30,7 @@ Public Class frmEmployeeList
         With frmEmployeeDetails1
             .MdiParent = Me.MdiParent
             .Show()
+            .BringToFront()
             .btnReset.PerformClick()
             .txtEmpID.Text = row("EMPLOYEE_ID").ToString()
             .btnRefresh.PerformClick()

@@ -176,6 +176,10 @@ Public Class frmMDIParent
         frmManualAttendance1.Show()
     End Sub
 
+    Private Sub LogOut_ItemClick(sender As Object, e As ItemClickEventArgs) Handles LogOut.ItemClick
+        Me.Close()
+    End Sub
+
     Private Sub BarButtonItem14_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem14.ItemClick
         frmApplicationUser1.MdiParent = Me
         frmApplicationUser1.Show()

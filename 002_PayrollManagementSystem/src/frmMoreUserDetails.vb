@@ -29,7 +29,7 @@ Public Class frmMoreUserDetails
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         If txtEmpID.Text = "" Then
-            MsgBox("No employee selected. Save or open the employee first.", vbOKOnly + vbExclamation, "Information")
+            MsgBox("No employee selected. Open the employee from the Employee List first.", vbOKOnly + vbExclamation, "Information")
         ElseIf txtQIDNumber.Text = "" Then
             ErrorProvider1.SetError(txtQIDNumber, "Mandatory field.")
         Else
