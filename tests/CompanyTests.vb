@@ -49,11 +49,15 @@ Public Class CompanyTests
         form.txtPhoneNumber.Text = "555"
         form.txtEmail.Text = "info@acme.test"
         BrowseLogo(form, ImageFile(7, 3))
-        Assert.Equal(7, form.PictureBox1.Image.Width)
         Assert.True(Saved(form.btnSave))
         Dim row = Query("SELECT * FROM CompanyProfile").Rows.Cast(Of DataRow).Single()
         Assert.Equal("Acme|1 Main St|555|info@acme.test", String.Join("|", row("CompanyName"), row("Address"), row("PhoneNumber"), row("Email")))
         Assert.Equal(7, LogoWidth(row("CompanyLogo")))
+        form.Close()
+        Forms.frmMDIParent.CompanyDetails.PerformClick()
+        form = OpenForm(Of frmCompanyProfile1)()
+        Assert.Equal("Acme", form.txtCompanyName.Text)
+        Assert.Equal(7, form.PictureBox1.Image.Width)
     End Sub
 
     <Fact>

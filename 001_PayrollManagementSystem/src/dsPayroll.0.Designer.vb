@@ -267,23 +267,6 @@ Partial Public Class dsPayroll
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As Employee_InformationRow
-            Get
-                Return CType(Me.Rows(index),Employee_InformationRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event Employee_InformationRowChanging As Employee_InformationRowChangeEventHandler
         
@@ -298,119 +281,11 @@ Partial Public Class dsPayroll
     Partial Public Class AllowanceRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAllowance As AllowanceDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableAllowance = CType(Me.Table,AllowanceDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EMPLOYEE_ID() As Long
-            Get
-                Try 
-                    Return CType(Me(Me.tableAllowance.EMPLOYEE_IDColumn),Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EMPLOYEE_ID' in table 'Allowance' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAllowance.EMPLOYEE_IDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EMP_CODE() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableAllowance.EMP_CODEColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EMP_CODE' in table 'Allowance' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAllowance.EMP_CODEColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EmployeesName() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableAllowance.EmployeesNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EmployeesName' in table 'Allowance' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAllowance.EmployeesNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property MobileNumber() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableAllowance.MobileNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MobileNumber' in table 'Allowance' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAllowance.MobileNumberColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EnrollDate() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableAllowance.EnrollDateColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EnrollDate' in table 'Allowance' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAllowance.EnrollDateColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AllowanceName() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableAllowance.AllowanceNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AllowanceName' in table 'Allowance' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAllowance.AllowanceNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AllowanceAmount() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableAllowance.AllowanceAmountColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AllowanceAmount' in table 'Allowance' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAllowance.AllowanceAmountColumn) = value
-            End Set
-        End Property
     End Class
     
     '''<summary>
@@ -419,149 +294,11 @@ Partial Public Class dsPayroll
     Partial Public Class OvertimeRow
         Inherits Global.System.Data.DataRow
         
-        Private tableOvertime As OvertimeDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableOvertime = CType(Me.Table,OvertimeDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EMPLOYEE_ID() As Long
-            Get
-                Try 
-                    Return CType(Me(Me.tableOvertime.EMPLOYEE_IDColumn),Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EMPLOYEE_ID' in table 'Overtime' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableOvertime.EMPLOYEE_IDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EMP_CODE() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableOvertime.EMP_CODEColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EMP_CODE' in table 'Overtime' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableOvertime.EMP_CODEColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EmployeesName() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableOvertime.EmployeesNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EmployeesName' in table 'Overtime' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableOvertime.EmployeesNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property MobileNumber() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableOvertime.MobileNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MobileNumber' in table 'Overtime' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableOvertime.MobileNumberColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EnrollDate() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableOvertime.EnrollDateColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EnrollDate' in table 'Overtime' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableOvertime.EnrollDateColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property StartTime() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableOvertime.StartTimeColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'StartTime' in table 'Overtime' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableOvertime.StartTimeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EndTime() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableOvertime.EndTimeColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EndTime' in table 'Overtime' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableOvertime.EndTimeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Overtime_Mins() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableOvertime.Overtime_MinsColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Overtime_Mins' in table 'Overtime' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableOvertime.Overtime_MinsColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property OvertimeRate() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableOvertime.OvertimeRateColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'OvertimeRate' in table 'Overtime' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableOvertime.OvertimeRateColumn) = value
-            End Set
-        End Property
     End Class
     
     '''<summary>
@@ -570,280 +307,11 @@ Partial Public Class dsPayroll
     Partial Public Class SalarySlipRow
         Inherits Global.System.Data.DataRow
         
-        Private tableSalarySlip As SalarySlipDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableSalarySlip = CType(Me.Table,SalarySlipDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PAYROLL_ID() As Integer
-            Get
-                Return CType(Me(Me.tableSalarySlip.PAYROLL_IDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableSalarySlip.PAYROLL_IDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EMP_CODE() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.EMP_CODEColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EMP_CODE' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.EMP_CODEColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EmployeesName() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.EmployeesNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EmployeesName' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.EmployeesNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property FathersName() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.FathersNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FathersName' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.FathersNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property MobileNumber() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.MobileNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MobileNumber' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.MobileNumberColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SalaryDate() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.SalaryDateColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SalaryDate' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.SalaryDateColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property BasicSalary() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.BasicSalaryColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'BasicSalary' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.BasicSalaryColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Overtime() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.OvertimeColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Overtime' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.OvertimeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Allowances() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.AllowancesColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Allowances' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.AllowancesColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Bonus() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.BonusColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Bonus' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.BonusColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property GrossPay() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.GrossPayColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'GrossPay' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.GrossPayColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Deduction() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.DeductionColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Deduction' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.DeductionColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property CashAdvance() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.CashAdvanceColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CashAdvance' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.CashAdvanceColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property IncomeTAX() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.IncomeTAXColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IncomeTAX' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.IncomeTAXColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property FinalSalary() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.FinalSalaryColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FinalSalary' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.FinalSalaryColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property TotalPresentDays() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.TotalPresentDaysColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TotalPresentDays' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.TotalPresentDaysColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SalaryDateFrom() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.SalaryDateFromColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SalaryDateFrom' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.SalaryDateFromColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SalaryDateTo() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableSalarySlip.SalaryDateToColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SalaryDateTo' in table 'SalarySlip' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSalarySlip.SalaryDateToColumn) = value
-            End Set
-        End Property
     End Class
     
     '''<summary>
@@ -853,33 +321,11 @@ Partial Public Class dsPayroll
     Public Class Employee_InformationRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private eventRow As Employee_InformationRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New(ByVal row As Employee_InformationRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Row() As Employee_InformationRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
     
     '''<summary>
@@ -889,33 +335,11 @@ Partial Public Class dsPayroll
     Public Class AttendanceSummaryRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private eventRow As AttendanceSummaryRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New(ByVal row As AttendanceSummaryRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Row() As AttendanceSummaryRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
     
     '''<summary>
@@ -925,33 +349,11 @@ Partial Public Class dsPayroll
     Public Class AllowanceRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private eventRow As AllowanceRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New(ByVal row As AllowanceRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Row() As AllowanceRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
     
     '''<summary>
@@ -961,33 +363,11 @@ Partial Public Class dsPayroll
     Public Class OvertimeRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private eventRow As OvertimeRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New(ByVal row As OvertimeRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Row() As OvertimeRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
     
     '''<summary>
@@ -997,33 +377,11 @@ Partial Public Class dsPayroll
     Public Class SalarySlipRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private eventRow As SalarySlipRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New(ByVal row As SalarySlipRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Row() As SalarySlipRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
     
 End Class

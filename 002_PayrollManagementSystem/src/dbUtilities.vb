@@ -43,6 +43,16 @@ Public Module dbUtilities
         combo.SelectedIndex = -1
     End Sub
 
+    ''' <summary>
+    ''' Shows in the grid the rows of a query whose @p0 and @p1 are the From and To dates, and
+    ''' the sum of one of its columns in the total label.
+    ''' </summary>
+    Public Sub FillDateRangeList(ByVal SQLQuery As String, ByVal totalColumn As String, ByVal dtpFrom As DateTimePicker, ByVal dtpTo As DateTimePicker, ByVal grid As DataGridView, ByVal lblTotal As Label)
+        ExecuteSQLQuery(SQLQuery, dtpFrom.Value.Date, dtpTo.Value.Date)
+        grid.DataSource = sqlDT
+        lblTotal.Text = "Total: " & Format(num_fltr(sqlDT.Compute("SUM(" & totalColumn & ")", "")), "0.00")
+    End Sub
+
     Public Function str_repl(ByVal value As String) As String
         Return value.Replace("\", "\\").Replace("'", "''")
     End Function

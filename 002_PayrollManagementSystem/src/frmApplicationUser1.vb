@@ -5,20 +5,25 @@ Public Class frmApplicationUser1
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ErrorProvider1.Clear()
-        Dim missing = New Control() {txtFullName, txtUserName, txtPassword, cmbUserType}.Where(Function(box) box.Text = "").ToList()
-        For Each box As Control In missing
-            ErrorProvider1.SetError(box, "Mandatory field.")
-        Next
-        If missing.Count > 0 Then Exit Sub
-        If btnSave.Text = "SAVE" Then
-            dbUtilities.ExecuteSQLQuery("INSERT INTO ApplicationUser (Full_Name, User_Name, Password, Email, UserType) VALUES (@p0, @p1, @p2, @p3, @p4)",
-                                        txtFullName.Text, txtUserName.Text, txtPassword.Text, txtEmail.Text, cmbUserType.Text)
+        If txtFullName.Text = "" Then
+            ErrorProvider1.SetError(txtFullName, "Mandatory field.")
+        ElseIf txtUserName.Text = "" Then
+            ErrorProvider1.SetError(txtUserName, "Mandatory field.")
+        ElseIf txtPassword.Text = "" Then
+            ErrorProvider1.SetError(txtPassword, "Mandatory field.")
+        ElseIf cmbUserType.Text = "" Then
+            ErrorProvider1.SetError(cmbUserType, "Mandatory field.")
         Else
-            dbUtilities.ExecuteSQLQuery("UPDATE ApplicationUser SET Full_Name = @p0, User_Name = @p1, Password = @p2, Email = @p3, UserType = @p4 WHERE USER_ID = @p5",
-                                        txtFullName.Text, txtUserName.Text, txtPassword.Text, txtEmail.Text, cmbUserType.Text, txtUserID.Text)
+            If btnSave.Text = "SAVE" Then
+                dbUtilities.ExecuteSQLQuery("INSERT INTO ApplicationUser (Full_Name, User_Name, Password, Email, UserType) VALUES (@p0, @p1, @p2, @p3, @p4)",
+                                            txtFullName.Text, txtUserName.Text, txtPassword.Text, txtEmail.Text, cmbUserType.Text)
+            Else
+                dbUtilities.ExecuteSQLQuery("UPDATE ApplicationUser SET Full_Name = @p0, User_Name = @p1, Password = @p2, Email = @p3, UserType = @p4 WHERE USER_ID = @p5",
+                                            txtFullName.Text, txtUserName.Text, txtPassword.Text, txtEmail.Text, cmbUserType.Text, txtUserID.Text)
+            End If
+            btnReset.PerformClick()
+            MsgBox("Record has been saved successfully.", vbOKOnly + vbInformation, "Information")
         End If
-        btnReset.PerformClick()
-        MsgBox("Record has been saved successfully.", vbOKOnly + vbInformation, "Information")
     End Sub
 
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click

@@ -11,16 +11,16 @@ Public Class frmAttendanceCard1
     End Sub
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
+        ErrorProvider1.Clear()
         If cmbEmployee.SelectedIndex = -1 Then
             ErrorProvider1.SetError(cmbEmployee, "Mandatory field.")
-            Exit Sub
+        Else
+            dbUtilities.ExecuteSQLQuery("SELECT DATE_FORMAT(AttendanceDate, '%Y-%m-%d') AS `Date`, TIME(TimeIn) AS `Time In`, TIME(TimeOut) AS `Time Out`" _
+                & " FROM Attendance WHERE EMPLOYEE_ID = @p0 AND AttendanceDate BETWEEN @p1 AND @p2 ORDER BY AttendanceDate, TimeIn",
+                cmbEmployee.SelectedValue, dtpFrom.Value.Date, dtpTo.Value.Date)
+            DataGridView1.DataSource = dbUtilities.sqlDT
+            lblDaysPresent.Text = "Days present: " & dbUtilities.sqlDT.DefaultView.ToTable(True, "Date").Rows.Count
         End If
-        ErrorProvider1.Clear()
-        dbUtilities.ExecuteSQLQuery("SELECT DATE_FORMAT(AttendanceDate, '%Y-%m-%d') AS `Date`, TIME(TimeIn) AS `Time In`, TIME(TimeOut) AS `Time Out`" _
-            & " FROM Attendance WHERE EMPLOYEE_ID = @p0 AND AttendanceDate BETWEEN @p1 AND @p2 ORDER BY AttendanceDate, TimeIn",
-            cmbEmployee.SelectedValue, dtpFrom.Value.Date, dtpTo.Value.Date)
-        DataGridView1.DataSource = dbUtilities.sqlDT
-        lblDaysPresent.Text = "Days present: " & dbUtilities.sqlDT.DefaultView.ToTable(True, "Date").Rows.Count
     End Sub
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click

@@ -4,21 +4,24 @@
 Public Class frmChangePassword
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ErrorProvider1.Clear()
-        Dim missing = {txtCurrentPassword, txtNewPassword, txtConfirmPassword}.Where(Function(box) box.Text = "").ToList()
-        For Each box As Control In missing
-            ErrorProvider1.SetError(box, "Mandatory field.")
-        Next
-        If missing.Count > 0 Then Exit Sub
-        Dim userName As String = frmLogIn.txtUserName.Text
-        dbUtilities.ExecuteSQLQuery("SELECT USER_ID FROM ApplicationUser WHERE User_Name = @p0 AND Password = @p1", userName, txtCurrentPassword.Text)
-        If dbUtilities.sqlDT.Rows.Count = 0 Then
-            MsgBox("The current password is not correct.", vbOKOnly + vbExclamation, "Change Password")
-        ElseIf txtNewPassword.Text <> txtConfirmPassword.Text Then
-            MsgBox("The new password and its confirmation differ.", vbOKOnly + vbExclamation, "Change Password")
+        If txtCurrentPassword.Text = "" Then
+            ErrorProvider1.SetError(txtCurrentPassword, "Mandatory field.")
+        ElseIf txtNewPassword.Text = "" Then
+            ErrorProvider1.SetError(txtNewPassword, "Mandatory field.")
+        ElseIf txtConfirmPassword.Text = "" Then
+            ErrorProvider1.SetError(txtConfirmPassword, "Mandatory field.")
         Else
-            dbUtilities.ExecuteSQLQuery("UPDATE ApplicationUser SET Password = @p0 WHERE USER_ID = @p1", txtNewPassword.Text, dbUtilities.sqlDT.Rows(0)("USER_ID"))
-            btnReset.PerformClick()
-            MsgBox("Password has been changed successfully.", vbOKOnly + vbInformation, "Information")
+            Dim userName As String = frmLogIn.txtUserName.Text
+            dbUtilities.ExecuteSQLQuery("SELECT USER_ID FROM ApplicationUser WHERE User_Name = @p0 AND Password = @p1", userName, txtCurrentPassword.Text)
+            If dbUtilities.sqlDT.Rows.Count = 0 Then
+                MsgBox("The current password is not correct.", vbOKOnly + vbExclamation, "Change Password")
+            ElseIf txtNewPassword.Text <> txtConfirmPassword.Text Then
+                MsgBox("The new password and its confirmation differ.", vbOKOnly + vbExclamation, "Change Password")
+            Else
+                dbUtilities.ExecuteSQLQuery("UPDATE ApplicationUser SET Password = @p0 WHERE USER_ID = @p1", txtNewPassword.Text, dbUtilities.sqlDT.Rows(0)("USER_ID"))
+                btnReset.PerformClick()
+                MsgBox("Password has been changed successfully.", vbOKOnly + vbInformation, "Information")
+            End If
         End If
     End Sub
 

@@ -18,15 +18,19 @@ Public Class frmFingerprintRegistration
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        ErrorProvider1.SetError(cmbEmployee, If(cmbEmployee.SelectedIndex = -1, "Mandatory field.", ""))
-        ErrorProvider1.SetError(PictureBox1, If(PictureBox1.Image Is Nothing, "Mandatory field.", ""))
-        If cmbEmployee.SelectedIndex = -1 Or PictureBox1.Image Is Nothing Then Exit Sub
-        Dim ms As New MemoryStream()
-        PictureBox1.Image.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
-        dbUtilities.ExecuteSQLQuery("INSERT INTO Fingerprint (EMPLOYEE_ID, FingerprintImage, EnrollDate) VALUES (@p0, @p1, @p2)" _
-            & " ON DUPLICATE KEY UPDATE FingerprintImage = @p1, EnrollDate = @p2", cmbEmployee.SelectedValue, ms.ToArray(), Today)
-        btnReset.PerformClick()
-        MsgBox("Record has been saved successfully.", vbOKOnly + vbInformation, "Information")
+        ErrorProvider1.Clear()
+        If cmbEmployee.SelectedIndex = -1 Then
+            ErrorProvider1.SetError(cmbEmployee, "Mandatory field.")
+        ElseIf PictureBox1.Image Is Nothing Then
+            ErrorProvider1.SetError(PictureBox1, "Mandatory field.")
+        Else
+            Dim ms As New MemoryStream()
+            PictureBox1.Image.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
+            dbUtilities.ExecuteSQLQuery("INSERT INTO Fingerprint (EMPLOYEE_ID, FingerprintImage, EnrollDate) VALUES (@p0, @p1, @p2)" _
+                & " ON DUPLICATE KEY UPDATE FingerprintImage = @p1, EnrollDate = @p2", cmbEmployee.SelectedValue, ms.ToArray(), Today)
+            btnReset.PerformClick()
+            MsgBox("Record has been saved successfully.", vbOKOnly + vbInformation, "Information")
+        End If
     End Sub
 
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click

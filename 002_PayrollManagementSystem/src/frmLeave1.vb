@@ -11,14 +11,15 @@ Public Class frmLeave1
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+        ErrorProvider1.Clear()
         If cmbEmployee.SelectedIndex = -1 Then
             ErrorProvider1.SetError(cmbEmployee, "Mandatory field.")
-            Exit Sub
+        Else
+            dbUtilities.ExecuteSQLQuery("INSERT INTO EmployeeLeave (EMPLOYEE_ID, DateFrom, DateTo, TotalDays, Reason) VALUES (@p0, @p1, @p2, @p3, @p4)",
+                cmbEmployee.SelectedValue, dtpFrom.Value.Date, dtpTo.Value.Date, dbUtilities.num_fltr(txtTotalDays.Text), txtReason.Text)
+            btnReset.PerformClick()
+            MsgBox("Record has been saved successfully.", vbOKOnly + vbInformation, "Information")
         End If
-        dbUtilities.ExecuteSQLQuery("INSERT INTO EmployeeLeave (EMPLOYEE_ID, DateFrom, DateTo, TotalDays, Reason) VALUES (@p0, @p1, @p2, @p3, @p4)",
-            cmbEmployee.SelectedValue, dtpFrom.Value.Date, dtpTo.Value.Date, dbUtilities.num_fltr(txtTotalDays.Text), txtReason.Text)
-        btnReset.PerformClick()
-        MsgBox("Record has been saved successfully.", vbOKOnly + vbInformation, "Information")
     End Sub
 
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click

@@ -8,7 +8,7 @@ Public Class frmListOfOvertimeEarnings1
     End Sub
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
-        DateRangeList.Fill("SELECT e.EmployeesName AS Employee, DATE_FORMAT(o.EnrollDate, '%Y-%m-%d') AS `Date`, DATE_FORMAT(o.StartTime, '%H:%i') AS `Start`," &
+        dbUtilities.FillDateRangeList("SELECT e.EmployeesName AS Employee, DATE_FORMAT(o.EnrollDate, '%Y-%m-%d') AS `Date`, DATE_FORMAT(o.StartTime, '%H:%i') AS `Start`," &
             " DATE_FORMAT(o.EndTime, '%H:%i') AS `End`, o.Overtime_Mins AS Minutes, o.OvertimeRate AS Rate, ROUND(o.Overtime_Mins / 60 * o.OvertimeRate, 2) AS Earnings" &
             " FROM Overtime o LEFT JOIN Employee_Information e ON e.EMPLOYEE_ID = o.EMPLOYEE_ID WHERE o.EnrollDate BETWEEN @p0 AND @p1 ORDER BY o.EnrollDate",
             "Earnings", dtpFrom, dtpTo, DataGridView1, lblTotal)

@@ -7,17 +7,18 @@ Public Class frmManualAttendance1
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+        ErrorProvider1.Clear()
         If cmbEmployee.SelectedIndex = -1 Then
             ErrorProvider1.SetError(cmbEmployee, "Mandatory field.")
-            Exit Sub
+        Else
+            Dim day As Date = dtpAttendanceDate.Value.Date
+            dbUtilities.ExecuteSQLQuery("INSERT INTO Attendance (EMPLOYEE_ID, AttendanceDate, TimeIn, TimeOut) VALUES (@p0, @p1, @p2, @p3)",
+                cmbEmployee.SelectedValue, day,
+                day.AddHours(dtpTimeIn.Value.Hour).AddMinutes(dtpTimeIn.Value.Minute),
+                day.AddHours(dtpTimeOut.Value.Hour).AddMinutes(dtpTimeOut.Value.Minute))
+            btnReset.PerformClick()
+            MsgBox("Record has been saved successfully.", vbOKOnly + vbInformation, "Information")
         End If
-        Dim day As Date = dtpAttendanceDate.Value.Date
-        dbUtilities.ExecuteSQLQuery("INSERT INTO Attendance (EMPLOYEE_ID, AttendanceDate, TimeIn, TimeOut) VALUES (@p0, @p1, @p2, @p3)",
-            cmbEmployee.SelectedValue, day,
-            day.AddHours(dtpTimeIn.Value.Hour).AddMinutes(dtpTimeIn.Value.Minute),
-            day.AddHours(dtpTimeOut.Value.Hour).AddMinutes(dtpTimeOut.Value.Minute))
-        btnReset.PerformClick()
-        MsgBox("Record has been saved successfully.", vbOKOnly + vbInformation, "Information")
     End Sub
 
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click

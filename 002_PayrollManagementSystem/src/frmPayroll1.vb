@@ -10,30 +10,31 @@ Public Class frmPayroll1
         ErrorProvider1.Clear()
         If cmbEmployee.SelectedIndex = -1 Then
             ErrorProvider1.SetError(cmbEmployee, "Mandatory field.")
-            Return False
+        ElseIf Not IsNumeric(txtBonus.Text) Then
+            ErrorProvider1.SetError(txtBonus, "Numeric input only!")
+        ElseIf Not IsNumeric(txtIncomeTax.Text) Then
+            ErrorProvider1.SetError(txtIncomeTax, "Numeric input only!")
+        Else
+            Dim period As String = " WHERE EMPLOYEE_ID = @p0 AND EnrollDate BETWEEN @p1 AND @p2"
+            dbUtilities.ExecuteSQLQuery("SELECT (SELECT BasicSalary FROM Employee_Information WHERE EMPLOYEE_ID = @p0) AS BasicSalary," _
+                & " (SELECT IFNULL(SUM(Overtime_Mins / 60 * OvertimeRate), 0) FROM Overtime" & period & ") AS Overtime," _
+                & " (SELECT IFNULL(SUM(AllowanceAmount), 0) FROM Allowance" & period & ") AS Allowances," _
+                & " (SELECT IFNULL(SUM(DeductionAmount), 0) FROM Deduction" & period & ") AS Deduction," _
+                & " (SELECT IFNULL(SUM(Amount), 0) FROM CashAdvance" & period & ") AS CashAdvance," _
+                & " (SELECT COUNT(DISTINCT AttendanceDate) FROM Attendance WHERE EMPLOYEE_ID = @p0 AND AttendanceDate BETWEEN @p1 AND @p2) AS PresentDays",
+                cmbEmployee.SelectedValue, dtpFrom.Value.Date, dtpTo.Value.Date)
+            Dim row As DataRow = dbUtilities.sqlDT.Rows(0)
+            txtBasicSalary.Text = dbUtilities.Decrypt(dbUtilities.Base64Decode(row("BasicSalary")))
+            txtOvertime.Text = row("Overtime")
+            txtAllowances.Text = row("Allowances")
+            txtDeduction.Text = row("Deduction")
+            txtCashAdvance.Text = row("CashAdvance")
+            txtPresentDays.Text = row("PresentDays")
+            txtGrossPay.Text = CDbl(txtBasicSalary.Text) + CDbl(txtOvertime.Text) + CDbl(txtAllowances.Text) + CDbl(txtBonus.Text)
+            txtFinalSalary.Text = CDbl(txtGrossPay.Text) - CDbl(txtDeduction.Text) - CDbl(txtCashAdvance.Text) - CDbl(txtIncomeTax.Text)
+            Return True
         End If
-        If Not IsNumeric(txtBonus.Text) Then ErrorProvider1.SetError(txtBonus, "Numeric input only!")
-        If Not IsNumeric(txtIncomeTax.Text) Then ErrorProvider1.SetError(txtIncomeTax, "Numeric input only!")
-        If Not IsNumeric(txtBonus.Text) Or Not IsNumeric(txtIncomeTax.Text) Then Return False
-
-        Dim period As String = " WHERE EMPLOYEE_ID = @p0 AND EnrollDate BETWEEN @p1 AND @p2)"
-        dbUtilities.ExecuteSQLQuery("SELECT (SELECT BasicSalary FROM Employee_Information WHERE EMPLOYEE_ID = @p0) AS BasicSalary," _
-            & " (SELECT IFNULL(SUM(Overtime_Mins / 60 * OvertimeRate), 0) FROM Overtime" & period & " AS Overtime," _
-            & " (SELECT IFNULL(SUM(AllowanceAmount), 0) FROM Allowance" & period & " AS Allowances," _
-            & " (SELECT IFNULL(SUM(DeductionAmount), 0) FROM Deduction" & period & " AS Deduction," _
-            & " (SELECT IFNULL(SUM(Amount), 0) FROM CashAdvance" & period & " AS CashAdvance," _
-            & " (SELECT COUNT(DISTINCT AttendanceDate) FROM Attendance" & period.Replace("EnrollDate", "AttendanceDate") & " AS PresentDays",
-            cmbEmployee.SelectedValue, dtpFrom.Value.Date, dtpTo.Value.Date)
-        Dim row As DataRow = dbUtilities.sqlDT.Rows(0)
-        txtBasicSalary.Text = dbUtilities.Decrypt(dbUtilities.Base64Decode(row("BasicSalary")))
-        txtOvertime.Text = row("Overtime")
-        txtAllowances.Text = row("Allowances")
-        txtDeduction.Text = row("Deduction")
-        txtCashAdvance.Text = row("CashAdvance")
-        txtPresentDays.Text = row("PresentDays")
-        txtGrossPay.Text = CDbl(txtBasicSalary.Text) + CDbl(txtOvertime.Text) + CDbl(txtAllowances.Text) + CDbl(txtBonus.Text)
-        txtFinalSalary.Text = CDbl(txtGrossPay.Text) - CDbl(txtDeduction.Text) - CDbl(txtCashAdvance.Text) - CDbl(txtIncomeTax.Text)
-        Return True
+        Return False
     End Function
 
     Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click

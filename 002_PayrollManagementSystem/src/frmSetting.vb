@@ -8,19 +8,24 @@ Public Class frmSetting
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ErrorProvider1.Clear()
-        Dim missing = {txtServer, txtPort, txtDatabase, txtUserName}.Where(Function(box) box.Text = "").ToList()
-        For Each box As Control In missing
-            ErrorProvider1.SetError(box, "Mandatory field.")
-        Next
-        If missing.Count > 0 Then Exit Sub
-        My.Settings.Server = txtServer.Text
-        My.Settings.Port = txtPort.Text
-        My.Settings.Database = txtDatabase.Text
-        My.Settings.UserName = txtUserName.Text
-        My.Settings.Password = txtPassword.Text
-        My.Settings.Save()
-        dbUtilities.InitializeDatabaseConnection()
-        MsgBox("Record has been saved successfully.", vbOKOnly + vbInformation, "Information")
+        If txtServer.Text = "" Then
+            ErrorProvider1.SetError(txtServer, "Mandatory field.")
+        ElseIf txtPort.Text = "" Then
+            ErrorProvider1.SetError(txtPort, "Mandatory field.")
+        ElseIf txtDatabase.Text = "" Then
+            ErrorProvider1.SetError(txtDatabase, "Mandatory field.")
+        ElseIf txtUserName.Text = "" Then
+            ErrorProvider1.SetError(txtUserName, "Mandatory field.")
+        Else
+            My.Settings.Server = txtServer.Text
+            My.Settings.Port = txtPort.Text
+            My.Settings.Database = txtDatabase.Text
+            My.Settings.UserName = txtUserName.Text
+            My.Settings.Password = txtPassword.Text
+            My.Settings.Save()
+            dbUtilities.InitializeDatabaseConnection()
+            MsgBox("Record has been saved successfully.", vbOKOnly + vbInformation, "Information")
+        End If
     End Sub
 
     Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click

@@ -45,26 +45,16 @@ Namespace DevExpress.XtraBars.ToastNotifications
     Public Class ToastNotificationEventArgs
         Inherits EventArgs
         Public ReadOnly Property NotificationID As Object
-        Public Sub New(notificationID As Object)
-            Me.NotificationID = notificationID
-        End Sub
     End Class
 
     Public Class ToastNotificationActivatedEventArgs
         Inherits ToastNotificationEventArgs
         Public ReadOnly Property Arguments As String
-        Public Sub New(notificationID As Object, arguments As String)
-            MyBase.New(notificationID)
-            Me.Arguments = arguments
-        End Sub
     End Class
 
     Public Class UpdateToastContentEventArgs
         Inherits EventArgs
         Public ReadOnly Property ToastContent As XmlDocument
-        Public Sub New(toastContent As XmlDocument)
-            Me.ToastContent = toastContent
-        End Sub
     End Class
 
     Public Class ToastNotificationActivator
@@ -103,12 +93,8 @@ Namespace DevExpress.XtraBars.ToastNotifications
     ''' <summary>A shown toast: Text is the header; labels "lblBody" and "lblBody2" hold the bodies.</summary>
     Public Class ToastForm
         Inherits Form
-        Public ReadOnly Property Header As String
-        Public ReadOnly Property Body As String
-        Public ReadOnly Property Body2 As String
 
         Public Sub New(header As String, body As String, body2 As String)
-            Me.Header = header : Me.Body = body : Me.Body2 = body2
             Name = "ToastForm" : Text = header
             FormBorderStyle = FormBorderStyle.FixedToolWindow
             ShowInTaskbar = False : TopMost = True

@@ -2,7 +2,6 @@
 ' Bar items, ribbon form/control/pages/groups, status bar, dock controls, toolbar form manager.
 Imports System.ComponentModel
 Imports System.Collections.ObjectModel
-Imports System.Linq
 
 Namespace DevExpress.XtraBars
 
@@ -127,7 +126,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property SearchEditItem As New BarItem
         Public Property MaxItemId As Integer
         Public Property StatusBar As RibbonStatusBar
-        Private built As Boolean
 
         Public Sub New()
             Dock = DockStyle.Top
@@ -139,14 +137,8 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             Build()
         End Sub
-        Protected Overrides Sub OnHandleCreated(e As EventArgs)
-            MyBase.OnHandleCreated(e)
-            If Not built Then Build()
-        End Sub
 
         Private Sub Build()
-            built = True
-            For Each c As Control In Controls.Cast(Of Control).ToArray() : c.Dispose() : Next
             Dim tabs As New TabControl With {.Dock = DockStyle.Fill, .Name = "RibbonTabs"}
             For Each p In Pages
                 Dim flow As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True}

@@ -1,35 +1,24 @@
 ' Stand-in for the DevExpress WinForms controls, used so the program builds and runs.
 ' XtraForm, PictureEdit, editor enums and repository items (inert settings holders).
 Imports System.ComponentModel
-Imports System.IO
 
 Namespace DevExpress.XtraEditors
     Public Class XtraForm
         Inherits Form
     End Class
 
-    ''' <summary>Shows an image like a PictureBox; EditValue takes an Image or the bytes of one.</summary>
+    ''' <summary>Shows an image like a PictureBox; EditValue sets the Image.</summary>
     Public Class PictureEdit
         Inherits PictureBox
         Public ReadOnly Property Properties As New Repository.RepositoryItemPictureEdit
-        Private raw As Object, rawImage As Image
 
         Public Sub New()
             SizeMode = PictureBoxSizeMode.Zoom
         End Sub
 
-        Public Property EditValue As Object
-            Get
-                Return If(raw IsNot Nothing AndAlso Image Is rawImage, raw, Image)
-            End Get
+        Public WriteOnly Property EditValue As Object
             Set(value As Object)
-                Dim bytes = TryCast(value, Byte())
-                If bytes IsNot Nothing Then
-                    Image = If(bytes.Length = 0, Nothing, Image.FromStream(New MemoryStream(bytes)))
-                Else
-                    Image = TryCast(value, Image)
-                End If
-                raw = value : rawImage = Image
+                Image = TryCast(value, Image)
             End Set
         End Property
     End Class
