@@ -23,6 +23,14 @@ Public Module dbUtilities
     ''' </summary>
     Public Sub ExecuteSQLQuery(ByVal SQLQuery As String, ParamArray values() As Object)
         Dim table As New DataTable
+        FillDataTable(table, SQLQuery, values)
+        sqlDT = table
+    End Sub
+
+    ''' <summary>
+    ''' Adds the rows of a query to the given table (a dsPayroll table, say). Values are bound to @p0, @p1, … in order.
+    ''' </summary>
+    Public Sub FillDataTable(ByVal table As DataTable, ByVal SQLQuery As String, ParamArray values() As Object)
         Using cn As New MySqlConnection(CnString), cm As New MySqlCommand(SQLQuery, cn)
             For i As Integer = 0 To values.Length - 1
                 cm.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
@@ -31,7 +39,6 @@ Public Module dbUtilities
                 da.Fill(table)
             End Using
         End Using
-        sqlDT = table
     End Sub
 
     Public Sub FillDataComboBox(ByVal SQLQuery As String, ByVal ValueMember As String, ByVal DisplayMember As String, ByVal combo As ComboBox)

@@ -1,4 +1,3 @@
-Imports MySql.Data.MySqlClient
 Public Class frmPayslip1
     Dim ds As New dsPayroll()
 
@@ -15,12 +14,9 @@ Public Class frmPayslip1
         End If
         ErrorProvider1.Clear()
         ds.SalarySlip.Clear()
-        Using da As New MySqlDataAdapter("SELECT p.PAYROLL_ID, e.EMP_CODE, e.EmployeesName, e.FathersName, e.MobileNumber, p.SalaryDate, p.BasicSalary, p.Overtime," _
+        dbUtilities.FillDataTable(ds.SalarySlip, "SELECT p.PAYROLL_ID, e.EMP_CODE, e.EmployeesName, e.FathersName, e.MobileNumber, p.SalaryDate, p.BasicSalary, p.Overtime," _
             & " p.Allowances, p.Bonus, p.GrossPay, p.Deduction, p.CashAdvance, p.IncomeTAX, p.FinalSalary, p.TotalPresentDays, p.SalaryDateFrom, p.SalaryDateTo" _
-            & " FROM Payroll p JOIN Employee_Information e ON e.EMPLOYEE_ID = p.EMPLOYEE_ID WHERE p.PAYROLL_ID = @p0", dbUtilities.CnString)
-            da.SelectCommand.Parameters.AddWithValue("@p0", cmbPayroll.SelectedValue)
-            da.Fill(ds.SalarySlip)
-        End Using
+            & " FROM Payroll p JOIN Employee_Information e ON e.EMPLOYEE_ID = p.EMPLOYEE_ID WHERE p.PAYROLL_ID = @p0", cmbPayroll.SelectedValue)
     End Sub
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click

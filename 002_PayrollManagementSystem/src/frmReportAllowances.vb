@@ -1,4 +1,3 @@
-Imports MySql.Data.MySqlClient
 Public Class frmReportAllowances
     Dim ds As New dsPayroll()
 
@@ -10,11 +9,8 @@ Public Class frmReportAllowances
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
         ds.Allowance.Clear()
-        Using da As New MySqlDataAdapter("SELECT a.EMPLOYEE_ID, e.EMP_CODE, e.EmployeesName, e.MobileNumber, a.EnrollDate, a.AllowanceName, a.AllowanceAmount" _
-            & " FROM Allowance a JOIN Employee_Information e ON e.EMPLOYEE_ID = a.EMPLOYEE_ID WHERE a.EnrollDate BETWEEN @p0 AND @p1 ORDER BY a.EnrollDate, e.EmployeesName", dbUtilities.CnString)
-            da.SelectCommand.Parameters.AddWithValue("@p0", dtpFrom.Value.Date)
-            da.SelectCommand.Parameters.AddWithValue("@p1", dtpTo.Value.Date)
-            da.Fill(ds.Allowance)
-        End Using
+        dbUtilities.FillDataTable(ds.Allowance, "SELECT a.EMPLOYEE_ID, e.EMP_CODE, e.EmployeesName, e.MobileNumber, a.EnrollDate, a.AllowanceName, a.AllowanceAmount" _
+            & " FROM Allowance a JOIN Employee_Information e ON e.EMPLOYEE_ID = a.EMPLOYEE_ID WHERE a.EnrollDate BETWEEN @p0 AND @p1 ORDER BY a.EnrollDate, e.EmployeesName",
+            dtpFrom.Value.Date, dtpTo.Value.Date)
     End Sub
 End Class

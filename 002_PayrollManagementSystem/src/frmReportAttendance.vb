@@ -1,4 +1,3 @@
-Imports MySql.Data.MySqlClient
 Public Class frmReportAttendance
     Dim ds As New dsPayroll()
 
@@ -10,12 +9,9 @@ Public Class frmReportAttendance
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
         ds.AttendanceSummary.Clear()
-        Using da As New MySqlDataAdapter("SELECT e.EMP_CODE, e.EmployeesName, e.FathersName, w.ShiftName, d.DepartmentName, a.EMPLOYEE_ID, a.TimeIn, a.TimeOut, a.AttendanceDate" _
+        dbUtilities.FillDataTable(ds.AttendanceSummary, "SELECT e.EMP_CODE, e.EmployeesName, e.FathersName, w.ShiftName, d.DepartmentName, a.EMPLOYEE_ID, a.TimeIn, a.TimeOut, a.AttendanceDate" _
             & " FROM Attendance a JOIN Employee_Information e ON e.EMPLOYEE_ID = a.EMPLOYEE_ID" _
-            & " LEFT JOIN WorkingHours w ON w.ShiftID = e.ShiftID LEFT JOIN Department d ON d.DEP_ID = e.DEP_ID WHERE a.AttendanceDate BETWEEN @p0 AND @p1 ORDER BY a.AttendanceDate, e.EmployeesName", dbUtilities.CnString)
-            da.SelectCommand.Parameters.AddWithValue("@p0", dtpFrom.Value.Date)
-            da.SelectCommand.Parameters.AddWithValue("@p1", dtpTo.Value.Date)
-            da.Fill(ds.AttendanceSummary)
-        End Using
+            & " LEFT JOIN WorkingHours w ON w.ShiftID = e.ShiftID LEFT JOIN Department d ON d.DEP_ID = e.DEP_ID WHERE a.AttendanceDate BETWEEN @p0 AND @p1 ORDER BY a.AttendanceDate, e.EmployeesName",
+            dtpFrom.Value.Date, dtpTo.Value.Date)
     End Sub
 End Class

@@ -1,4 +1,3 @@
-Imports MySql.Data.MySqlClient
 Public Class frmReportOvertime
     Dim ds As New dsPayroll()
 
@@ -10,11 +9,8 @@ Public Class frmReportOvertime
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
         ds.Overtime.Clear()
-        Using da As New MySqlDataAdapter("SELECT o.EMPLOYEE_ID, e.EMP_CODE, e.EmployeesName, e.MobileNumber, o.EnrollDate, o.StartTime, o.EndTime, o.Overtime_Mins, o.OvertimeRate" _
-            & " FROM Overtime o JOIN Employee_Information e ON e.EMPLOYEE_ID = o.EMPLOYEE_ID WHERE o.EnrollDate BETWEEN @p0 AND @p1 ORDER BY o.EnrollDate, e.EmployeesName", dbUtilities.CnString)
-            da.SelectCommand.Parameters.AddWithValue("@p0", dtpFrom.Value.Date)
-            da.SelectCommand.Parameters.AddWithValue("@p1", dtpTo.Value.Date)
-            da.Fill(ds.Overtime)
-        End Using
+        dbUtilities.FillDataTable(ds.Overtime, "SELECT o.EMPLOYEE_ID, e.EMP_CODE, e.EmployeesName, e.MobileNumber, o.EnrollDate, o.StartTime, o.EndTime, o.Overtime_Mins, o.OvertimeRate" _
+            & " FROM Overtime o JOIN Employee_Information e ON e.EMPLOYEE_ID = o.EMPLOYEE_ID WHERE o.EnrollDate BETWEEN @p0 AND @p1 ORDER BY o.EnrollDate, e.EmployeesName",
+            dtpFrom.Value.Date, dtpTo.Value.Date)
     End Sub
 End Class
