@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>Company details, shifts, departments and designations.</summary>
 Public Class CompanyTests
@@ -7,24 +6,10 @@ Public Class CompanyTests
         ResetDatabase()
     End Sub
 
-    ''' <summary>A PNG file of the given size, standing for a logo on disk.</summary>
-    Private Function ImageFile(width As Integer, height As Integer) As String
-        Dim file As String = Path.GetTempFileName()
-        Using bmp As New Bitmap(width, height)
-            bmp.Save(file, Imaging.ImageFormat.Png)
-        End Using
-        Return file
-    End Function
-
     ''' <summary>What Browse leaves when the user picks the file (the file dialog is not driven).</summary>
     Private Sub BrowseLogo(form As frmCompanyProfile1, file As String)
         form.OpenFileDialog1.FileName = file
         form.PictureBox1.Image = Image.FromFile(file)
-    End Sub
-
-    ''' <summary>A user's double-click on a row of a grid.</summary>
-    Private Sub DoubleClickRow(grid As DataGridView, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
     End Sub
 
     Private Function LogoWidth(logo As Object) As Integer

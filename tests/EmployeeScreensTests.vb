@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>Employee list, more details (QID), attendance card and fingerprint registration.</summary>
 Public Class EmployeeScreensTests
@@ -7,24 +6,15 @@ Public Class EmployeeScreensTests
         ResetDatabase()
     End Sub
 
-    Private Function PngBytes(width As Integer, height As Integer) As Byte()
-        Using bmp As New Bitmap(width, height), ms As New MemoryStream()
-            bmp.Save(ms, Imaging.ImageFormat.Png)
-            Return ms.ToArray()
-        End Using
-    End Function
-
     Private Function OpenFromList(search As String) As frmEmployeeDetails1
         Dim list = OpenForm(Of frmEmployeeList)()
         list.txtSearch.Text = search
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(list.DataGridView1, {New DataGridViewCellEventArgs(1, 0)})
+        DoubleClickRow(list.DataGridView1, 0)
         Return OpenForm(Of frmEmployeeDetails1)()
     End Function
 
     Private Sub Browse(form As frmFingerprintRegistration, width As Integer, height As Integer)
-        Dim file As String = Path.GetTempFileName()
-        IO.File.WriteAllBytes(file, PngBytes(width, height))
+        Dim file As String = ImageFile(width, height)
         form.OpenFileDialog1.FileName = file
         form.PictureBox1.Image = Image.FromFile(file)
     End Sub
@@ -50,7 +40,7 @@ Public Class EmployeeScreensTests
     Public Sub DoubleClickOnTheListOpensTheEmployeeForUpdate()
         AddEmployee("E6", "Other Person")
         Dim id As Long = AddEmployee("E7", "Carl Lee", "3200")
-        Query("UPDATE Employee_Information SET DateOfBirth = '1990-05-17', Gender = 'Male', PHOTO_FILE_NAME = @p0 WHERE EMPLOYEE_ID = @p1", PngBytes(7, 5), id)
+        Query("UPDATE Employee_Information SET DateOfBirth = '1990-05-17', Gender = 'Male', PHOTO_FILE_NAME = @p0 WHERE EMPLOYEE_ID = @p1", File.ReadAllBytes(ImageFile(7, 5)), id)
         Query("INSERT INTO ApplicationUser (EMPLOYEE_ID, Full_Name, User_Name, Password, Email, UserType) VALUES (@p0, 'Carl Lee', 'carl', 'pw', 'c@x.q', 'User')", id)
         Program.Classic = True
         SignIn("admin", "admin")

@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Threading
 
 ''' <summary>Sign-in, the two main windows, the QID expiry notification and Employee Details.</summary>
@@ -91,10 +90,7 @@ Public Class StartTests
         Dim form = OpenForm(Of frmEmployeeDetails1)()
         Assert.Same(Forms.frmMDIParent, form.MdiParent)
         FillEmployee(form, "2500")
-        Dim photo As String = Path.GetTempFileName()
-        Using bmp As New Bitmap(4, 4)
-            bmp.Save(photo, Imaging.ImageFormat.Png)
-        End Using
+        Dim photo As String = ImageFile(4, 4)
         form.OpenFileDialog1.FileName = photo
         form.PictureBox1.Image = Image.FromFile(photo)
         Assert.Equal("Record has been saved successfully.", AnswerMsgBox(Sub() form.btnSave.PerformClick()))

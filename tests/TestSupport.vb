@@ -97,6 +97,20 @@ Friend Module TestSupport
         Return text
     End Function
 
+    ''' <summary>A PNG file of the given size, standing for an image the user picks on disk.</summary>
+    Public Function ImageFile(width As Integer, height As Integer) As String
+        Dim file As String = Path.GetTempFileName()
+        Using bmp As New Bitmap(width, height)
+            bmp.Save(file, Imaging.ImageFormat.Png)
+        End Using
+        Return file
+    End Function
+
+    ''' <summary>A user's double-click on a row of a grid.</summary>
+    Public Sub DoubleClickRow(grid As DataGridView, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
     ''' <summary>The open form of the given type, or Nothing.</summary>
     Public Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T).FirstOrDefault()

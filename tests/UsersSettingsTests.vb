@@ -32,8 +32,7 @@ Public Class UsersSettingsTests
         Forms.frmMDIParent1.OptionsToolStripMenuItem.PerformClick()
         Dim form = OpenForm(Of frmApplicationUser1)()
         Assert.Same(Forms.frmMDIParent1, form.MdiParent)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(form.DataGridView1, {New DataGridViewCellEventArgs(0, 0)})
+        DoubleClickRow(form.DataGridView1, 0)
         Assert.Equal("UPDATE", form.btnSave.Text)
         Assert.Equal("Administrator|admin|admin|Admin", form.txtFullName.Text & "|" & form.txtUserName.Text & "|" & form.txtPassword.Text & "|" & form.cmbUserType.Text)
         form.txtFullName.Text = "Chief"
