@@ -41,7 +41,7 @@ Public Class EmployeeScreensTests
         AddEmployee("E6", "Other Person")
         Dim id As Long = AddEmployee("E7", "Carl Lee", "3200")
         Query("UPDATE Employee_Information SET DateOfBirth = '1990-05-17', Gender = 'Male', PHOTO_FILE_NAME = @p0 WHERE EMPLOYEE_ID = @p1", File.ReadAllBytes(ImageFile(7, 5)), id)
-        Query("INSERT INTO ApplicationUser (EMPLOYEE_ID, Full_Name, User_Name, Password, Email, UserType) VALUES (@p0, 'Carl Lee', 'carl', 'pw', 'c@x.q', 'User')", id)
+        Query("INSERT INTO ApplicationUser (EMPLOYEE_ID, Full_Name, User_Name, Password, Email, UserType) VALUES (@p0, 'Carl Lee', 'carl', @p1, 'c@x.q', 'User')", id, dbUtilities.HashPassword("pw"))
         Program.Classic = True
         SignIn("admin", "admin")
         Forms.frmMDIParent1.EmployeeListToolStripMenuItem.PerformClick()
@@ -49,7 +49,7 @@ Public Class EmployeeScreensTests
         Assert.Same(Forms.frmMDIParent1, details.MdiParent)
         Assert.Equal("UPDATE", details.btnSave.Text)
         Assert.Equal(id.ToString(), details.txtEmpID.Text)
-        Assert.Equal("E7|Carl Lee|3200|Dept E7|Desg E7|Shift E7|Male|carl|pw|c@x.q", String.Join("|", details.txtEmployeesCode.Text, details.txtEmployeesName.Text,
+        Assert.Equal("E7|Carl Lee|3200|Dept E7|Desg E7|Shift E7|Male|carl|" & Query("SELECT Password FROM ApplicationUser WHERE User_Name = 'carl'").Rows(0)(0) & "|c@x.q", String.Join("|", details.txtEmployeesCode.Text, details.txtEmployeesName.Text,
             details.txtBasicSalary.Text, details.cmbDepartment.Text, details.cmbDesignation.Text, details.cmbShift.Text, details.cmbGender.Text,
             details.txtUserName.Text, details.txtPassword.Text, details.txtEmailID.Text))
         Assert.Equal(#5/17/1990#, details.dtpDateOfBirth.Value.Date)
@@ -60,6 +60,14 @@ Public Class EmployeeScreensTests
         Dim emp = Query("SELECT e.*, d.DepartmentName FROM Employee_Information e JOIN Department d ON d.DEP_ID = e.DEP_ID WHERE EMPLOYEE_ID = @p0", id).Rows(0)
         Assert.Equal("Carl Lee Jr|Dept E7|3200", emp("EmployeesName") & "|" & emp("DepartmentName") & "|" & dbUtilities.Decrypt(dbUtilities.Base64Decode(emp("BasicSalary"))))
         Assert.Equal(2, Query("SELECT * FROM Employee_Information").Rows.Count)
+        Assert.Null(SignIn("carl", "pw"))
+
+        details = OpenFromList("Carl")
+        details.txtUserName.Text = "carl2"
+        details.txtPassword.Text = "pw2"
+        AnswerMsgBox(Sub() details.btnSave.PerformClick())
+        Assert.Equal("Invalid user name or password.", SignIn("carl", "pw"))
+        Assert.Null(SignIn("carl2", "pw2"))
     End Sub
 
     <Fact>

@@ -94,6 +94,7 @@ Public Class StartTests
         form.OpenFileDialog1.FileName = photo
         form.PictureBox1.Image = Image.FromFile(photo)
         Assert.Equal("Record has been saved successfully.", AnswerMsgBox(Sub() form.btnSave.PerformClick()))
+        Assert.Equal("||", form.txtEmailID.Text & "|" & form.txtUserName.Text & "|" & form.txtPassword.Text)
 
         Dim emp = Query("SELECT e.*, d.DepartmentName, g.DesignationName, w.ShiftName FROM Employee_Information e JOIN Department d ON d.DEP_ID = e.DEP_ID JOIN Designation g ON g.DESG_ID = e.DESG_ID JOIN WorkingHours w ON w.ShiftID = e.ShiftID").Rows(0)
         Assert.Equal("Sales|Clerk|Day", emp("DepartmentName") & "|" & emp("DesignationName") & "|" & emp("ShiftName"))
@@ -102,7 +103,10 @@ Public Class StartTests
         Assert.IsType(Of Byte())(emp("PHOTO_FILE_NAME"))
         Dim user = Query("SELECT * FROM ApplicationUser WHERE User_Name = 'jane'").Rows(0)
         Assert.Equal(emp("EMPLOYEE_ID").ToString(), user("EMPLOYEE_ID").ToString())
-        Assert.Equal("secret|User|Jane Doe", user("Password") & "|" & user("UserType") & "|" & user("Full_Name"))
+        Assert.Equal("User|Jane Doe", user("UserType") & "|" & user("Full_Name"))
+        Assert.NotEqual("secret", user("Password"))
+        Forms.frmMDIParent.Close()
+        Assert.Null(SignIn("jane", "secret"))
     End Sub
 
     <Fact>

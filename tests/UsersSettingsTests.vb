@@ -17,7 +17,8 @@ Public Class UsersSettingsTests
         form.cmbUserType.SelectedItem = "User"
         Assert.Equal("Record has been saved successfully.", AnswerMsgBox(Sub() form.btnSave.PerformClick()))
         Dim user = Query("SELECT * FROM ApplicationUser WHERE User_Name = 'john'").Rows(0)
-        Assert.Equal("John Smith|pw1|john@example.com|User", user("Full_Name") & "|" & user("Password") & "|" & user("Email") & "|" & user("UserType"))
+        Assert.Equal("John Smith|john@example.com|User", user("Full_Name") & "|" & user("Email") & "|" & user("UserType"))
+        Assert.NotEqual("pw1", user("Password"))
         Assert.Equal(2, form.DataGridView1.Rows.Count)
         Assert.Equal("", form.txtUserName.Text)
         Forms.frmMDIParent.Close()
@@ -32,15 +33,16 @@ Public Class UsersSettingsTests
         Forms.frmMDIParent1.OptionsToolStripMenuItem.PerformClick()
         Dim form = OpenForm(Of frmApplicationUser1)()
         Assert.Same(Forms.frmMDIParent1, form.MdiParent)
+        Dim stored As String = Query("SELECT Password FROM ApplicationUser").Rows(0)(0)
         DoubleClickRow(form.DataGridView1, 0)
         Assert.Equal("UPDATE", form.btnSave.Text)
-        Assert.Equal("Administrator|admin|admin|Admin", form.txtFullName.Text & "|" & form.txtUserName.Text & "|" & form.txtPassword.Text & "|" & form.cmbUserType.Text)
+        Assert.Equal("Administrator|admin|" & stored & "|Admin", form.txtFullName.Text & "|" & form.txtUserName.Text & "|" & form.txtPassword.Text & "|" & form.cmbUserType.Text)
         form.txtFullName.Text = "Chief"
         form.txtEmail.Text = "chief@example.com"
         Assert.Equal("Record has been saved successfully.", AnswerMsgBox(Sub() form.btnSave.PerformClick()))
         Dim users = Query("SELECT * FROM ApplicationUser")
         Assert.Equal(1, users.Rows.Count)
-        Assert.Equal("Chief|admin|chief@example.com|Admin", users.Rows(0)("Full_Name") & "|" & users.Rows(0)("Password") & "|" & users.Rows(0)("Email") & "|" & users.Rows(0)("UserType"))
+        Assert.Equal("Chief|" & stored & "|chief@example.com|Admin", users.Rows(0)("Full_Name") & "|" & users.Rows(0)("Password") & "|" & users.Rows(0)("Email") & "|" & users.Rows(0)("UserType"))
         Assert.Equal("SAVE", form.btnSave.Text)
     End Sub
 
@@ -74,6 +76,7 @@ Public Class UsersSettingsTests
         form.txtNewPassword.Text = "n3w"
         form.txtConfirmPassword.Text = "n3w"
         Assert.Equal("Password has been changed successfully.", AnswerMsgBox(Sub() form.btnSave.PerformClick()))
+        Assert.NotEqual("n3w", Query("SELECT Password FROM ApplicationUser").Rows(0)(0))
         Forms.frmMDIParent1.PrintSetupToolStripMenuItem.PerformClick()
         Pump()
         Assert.Equal("Invalid user name or password.", SignIn("admin", "admin"))
@@ -83,6 +86,7 @@ Public Class UsersSettingsTests
 
     <Fact>
     Public Sub ChangePasswordRefusesWrongCurrentDifferentConfirmationAndEmptyFields()
+        Dim stored As String = Query("SELECT Password FROM ApplicationUser").Rows(0)(0)
         Dim form = OpenChangePassword()
         Assert.Null(AnswerMsgBox(Sub() form.btnSave.PerformClick()))
         Assert.Equal("Mandatory field.", form.ErrorProvider1.GetError(form.txtCurrentPassword))
@@ -93,7 +97,7 @@ Public Class UsersSettingsTests
         form.txtCurrentPassword.Text = "admin"
         form.txtConfirmPassword.Text = "other"
         Assert.Equal("The new password and its confirmation differ.", AnswerMsgBox(Sub() form.btnSave.PerformClick()))
-        Assert.Equal("admin", Query("SELECT Password FROM ApplicationUser").Rows(0)(0))
+        Assert.Equal(stored, Query("SELECT Password FROM ApplicationUser").Rows(0)(0))
     End Sub
 
     <Fact>

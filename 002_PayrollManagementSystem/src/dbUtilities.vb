@@ -9,6 +9,7 @@ Public Module dbUtilities
     Public CnString As String
     Public sqlDT As New DataTable
 
+    Private Const PasswordPrefix As String = "PBKDF2$"
     Private ReadOnly SalaryKey As Byte() = SHA256.Create().ComputeHash(Encoding.UTF8.GetBytes("PayrollManagementSystem.BasicSalary"))
 
     Public Sub InitializeDatabaseConnection()
@@ -85,6 +86,38 @@ Public Module dbUtilities
             aes.Key = SalaryKey
             aes.IV = data.Take(16).ToArray()
             Return Encoding.UTF8.GetString(aes.CreateDecryptor().TransformFinalBlock(data, 16, data.Length - 16))
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' A password as ApplicationUser stores it: "PBKDF2$" and, in Base64, a random salt and the salted PBKDF2 (SHA-256) hash.
+    ''' </summary>
+    Public Function HashPassword(ByVal password As String) As String
+        Dim salt(15) As Byte
+        Using rng As New RNGCryptoServiceProvider()
+            rng.GetBytes(salt)
+        End Using
+        Return PasswordPrefix & Convert.ToBase64String(salt.Concat(PasswordHash(password, salt)).ToArray())
+    End Function
+
+    ''' <summary>
+    ''' The ApplicationUser row of a user name whose stored password is the given one, or Nothing. A password
+    ''' stored before passwords were hashed is compared as it stands.
+    ''' </summary>
+    Public Function FindUser(ByVal userName As String, ByVal password As String) As DataRow
+        ExecuteSQLQuery("SELECT * FROM ApplicationUser WHERE User_Name = @p0", userName)
+        Return sqlDT.Select().FirstOrDefault(Function(user) VerifyPassword(password, user("Password").ToString()))
+    End Function
+
+    Private Function VerifyPassword(ByVal password As String, ByVal stored As String) As Boolean
+        If Not stored.StartsWith(PasswordPrefix) Then Return password = stored
+        Dim data As Byte() = Convert.FromBase64String(stored.Substring(PasswordPrefix.Length))
+        Return PasswordHash(password, data.Take(16).ToArray()).SequenceEqual(data.Skip(16))
+    End Function
+
+    Private Function PasswordHash(ByVal password As String, ByVal salt As Byte()) As Byte()
+        Using pbkdf2 As New Rfc2898DeriveBytes(password, salt, 100000, HashAlgorithmName.SHA256)
+            Return pbkdf2.GetBytes(32)
         End Using
     End Function
 

@@ -16,10 +16,10 @@ Public Class frmApplicationUser1
         Else
             If btnSave.Text = "SAVE" Then
                 dbUtilities.ExecuteSQLQuery("INSERT INTO ApplicationUser (Full_Name, User_Name, Password, Email, UserType) VALUES (@p0, @p1, @p2, @p3, @p4)",
-                                            txtFullName.Text, txtUserName.Text, txtPassword.Text, txtEmail.Text, cmbUserType.Text)
+                                            txtFullName.Text, txtUserName.Text, dbUtilities.HashPassword(txtPassword.Text), txtEmail.Text, cmbUserType.Text)
             Else
-                dbUtilities.ExecuteSQLQuery("UPDATE ApplicationUser SET Full_Name = @p0, User_Name = @p1, Password = @p2, Email = @p3, UserType = @p4 WHERE USER_ID = @p5",
-                                            txtFullName.Text, txtUserName.Text, txtPassword.Text, txtEmail.Text, cmbUserType.Text, txtUserID.Text)
+                dbUtilities.ExecuteSQLQuery("UPDATE ApplicationUser SET Full_Name = @p0, User_Name = @p1, Password = IF(Password = @p2, Password, @p6), Email = @p3, UserType = @p4 WHERE USER_ID = @p5",
+                                            txtFullName.Text, txtUserName.Text, txtPassword.Text, txtEmail.Text, cmbUserType.Text, txtUserID.Text, dbUtilities.HashPassword(txtPassword.Text))
             End If
             btnReset.PerformClick()
             MsgBox("Record has been saved successfully.", vbOKOnly + vbInformation, "Information")

@@ -12,13 +12,13 @@ Public Class frmChangePassword
             ErrorProvider1.SetError(txtConfirmPassword, "Mandatory field.")
         Else
             Dim userName As String = frmLogIn.txtUserName.Text
-            dbUtilities.ExecuteSQLQuery("SELECT USER_ID FROM ApplicationUser WHERE User_Name = @p0 AND Password = @p1", userName, txtCurrentPassword.Text)
-            If dbUtilities.sqlDT.Rows.Count = 0 Then
+            Dim user As DataRow = dbUtilities.FindUser(userName, txtCurrentPassword.Text)
+            If user Is Nothing Then
                 MsgBox("The current password is not correct.", vbOKOnly + vbExclamation, "Change Password")
             ElseIf txtNewPassword.Text <> txtConfirmPassword.Text Then
                 MsgBox("The new password and its confirmation differ.", vbOKOnly + vbExclamation, "Change Password")
             Else
-                dbUtilities.ExecuteSQLQuery("UPDATE ApplicationUser SET Password = @p0 WHERE USER_ID = @p1", txtNewPassword.Text, dbUtilities.sqlDT.Rows(0)("USER_ID"))
+                dbUtilities.ExecuteSQLQuery("UPDATE ApplicationUser SET Password = @p0 WHERE USER_ID = @p1", dbUtilities.HashPassword(txtNewPassword.Text), user("USER_ID"))
                 btnReset.PerformClick()
                 MsgBox("Password has been changed successfully.", vbOKOnly + vbInformation, "Information")
             End If

@@ -62,7 +62,9 @@ Public Class frmCompanyProfile1
         OpenFileDialog1.Title = "Browse image"
         OpenFileDialog1.Filter = "Image Files (JPEG,GIF,BMP,PNG)|*.jpg;*.jpeg;*.gif;*.bmp;*.png;"
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+            Dim earlierImage As Image = PictureBox1.Image
+            PictureBox1.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(OpenFileDialog1.FileName)))
+            earlierImage?.Dispose()
         End If
     End Sub
 

@@ -46,7 +46,7 @@ Public Class frmEmployeeDetails1
                   & "', '" & txtBasicSalary.Text _
                   & "') " _
                   )
-                dbUtilities.ExecuteSQLQuery("SELECT  EMPLOYEE_ID FROM     Employee_Information  ORDER BY EMPLOYEE_ID DESC")
+                dbUtilities.ExecuteSQLQuery("SELECT  EMPLOYEE_ID FROM     Employee_Information WHERE EMP_CODE = @p0 ORDER BY EMPLOYEE_ID DESC", txtEmployeesCode.Text)
                 Dim EMPLOYEE_ID As Double = CDbl(dbUtilities.sqlDT.Rows(0)("EMPLOYEE_ID"))
 
                 If Not OpenFileDialog1.FileName = "" Then
@@ -59,7 +59,7 @@ Public Class frmEmployeeDetails1
                     & "', '" & dbUtilities.str_repl(txtEmployeesName.Text) _
                     & "', '" & dbUtilities.str_repl(txtFathersName.Text) _
                     & "', '" & dbUtilities.str_repl(txtUserName.Text) _
-                    & "', '" & dbUtilities.str_repl(txtPassword.Text) _
+                    & "', '" & dbUtilities.str_repl(dbUtilities.HashPassword(txtPassword.Text)) _
                     & "', '" & dbUtilities.str_repl(txtEmailID.Text) _
                     & "', 'User') " _
                 )
@@ -91,6 +91,8 @@ Public Class frmEmployeeDetails1
                   & "'  WHERE EMPLOYEE_ID=" & dbUtilities.num_fltr(txtEmpID.Text) _
                   & " " _
                   )
+                dbUtilities.ExecuteSQLQuery("UPDATE ApplicationUser SET User_Name = @p0, Password = IF(Password = @p1, Password, @p2), Email = @p3 WHERE EMPLOYEE_ID = @p4",
+                                            txtUserName.Text, txtPassword.Text, dbUtilities.HashPassword(txtPassword.Text), txtEmailID.Text, dbUtilities.num_fltr(txtEmpID.Text))
 
                 If Not OpenFileDialog1.FileName = "" Then
                     UploadEmployeeImages(dbUtilities.num_fltr(txtEmpID.Text))
@@ -140,17 +142,19 @@ Public Class frmEmployeeDetails1
         Dim strPathCSV As String = FilePath & "\" & OpenFileDialog1.SafeFileName
 
         PictureBox1.Image.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
-        PhotoFile = ms.GetBuffer()
+        PhotoFile = ms.ToArray()
         len = ms.Length
         ms.Close()
-        Dim cn As New MySqlConnection(dbUtilities.CnString)
-        cn.Open()
-        Dim sql As String = "UPDATE Employee_Information SET PHOTO_FILE_NAME=@CompanyLogo WHERE EMPLOYEE_ID=" & EMPLOYEE_ID & " "
+        Using cn As New MySqlConnection(dbUtilities.CnString)
+            cn.Open()
+            Dim sql As String = "UPDATE Employee_Information SET PHOTO_FILE_NAME=@CompanyLogo WHERE EMPLOYEE_ID=" & EMPLOYEE_ID & " "
 
-        Dim cm As New MySqlCommand(sql, cn)
-        cm.Parameters.AddWithValue("@CompanyLogo", PhotoFile)
-        cm.ExecuteNonQuery()
-        cn.Close()
+            Using cm As New MySqlCommand(sql, cn)
+                cm.Parameters.AddWithValue("@CompanyLogo", PhotoFile)
+                cm.ExecuteNonQuery()
+            End Using
+            cn.Close()
+        End Using
 
     End Sub
 
@@ -172,6 +176,9 @@ Public Class frmEmployeeDetails1
         txtJobTitle.Text = ""
         txtBasicSalary.Text = ""
         dtpDateOfCommencement.Value = Now
+        txtEmailID.Text = ""
+        txtUserName.Text = ""
+        txtPassword.Text = ""
 
         ErrorProvider1.Clear()
 
@@ -193,7 +200,9 @@ Public Class frmEmployeeDetails1
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
 
-            PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+            Dim earlierImage As Image = PictureBox1.Image
+            PictureBox1.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(OpenFileDialog1.FileName)))
+            earlierImage?.Dispose()
             fileExtension = Path.GetExtension(OpenFileDialog1.FileName)
 
 

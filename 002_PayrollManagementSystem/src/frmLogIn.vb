@@ -6,13 +6,13 @@ Public Class frmLogIn
             Exit Sub
         End If
         dbUtilities.InitializeDatabaseConnection()
-        dbUtilities.ExecuteSQLQuery("SELECT * FROM ApplicationUser WHERE User_Name = @p0 AND Password = @p1", txtUserName.Text, txtPassword.Text)
-        If dbUtilities.sqlDT.Rows.Count = 0 Then
+        Dim user As DataRow = dbUtilities.FindUser(txtUserName.Text, txtPassword.Text)
+        If user Is Nothing Then
             MsgBox("Invalid user name or password.", vbOKOnly + vbExclamation, "Sign in")
             Exit Sub
         End If
-        My.Settings.userlevel = dbUtilities.sqlDT.Rows(0)("UserType").ToString()
-        Dim fullName As String = dbUtilities.sqlDT.Rows(0)("Full_Name").ToString()
+        My.Settings.userlevel = user("UserType").ToString()
+        Dim fullName As String = user("Full_Name").ToString()
         txtPassword.Text = ""
         Me.Hide()
         If Program.Classic Then

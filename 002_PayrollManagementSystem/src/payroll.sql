@@ -21,5 +21,6 @@ CREATE TABLE IF NOT EXISTS CashAdvance (CASH_ID BIGINT AUTO_INCREMENT PRIMARY KE
 CREATE TABLE IF NOT EXISTS Payroll (PAYROLL_ID INT AUTO_INCREMENT PRIMARY KEY, EMPLOYEE_ID BIGINT, SalaryDate DATE, SalaryDateFrom DATE, SalaryDateTo DATE,
   BasicSalary DOUBLE, Overtime DOUBLE, Allowances DOUBLE, Bonus DOUBLE, GrossPay DOUBLE, Deduction DOUBLE, CashAdvance DOUBLE, IncomeTAX DOUBLE,
   FinalSalary DOUBLE, TotalPresentDays DOUBLE);
+-- The user admin / admin, its password stored as dbUtilities.HashPassword stores it.
 INSERT INTO ApplicationUser (EMPLOYEE_ID, Full_Name, User_Name, Password, UserType)
-  SELECT 0, 'Administrator', 'admin', 'admin', 'Admin' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM ApplicationUser WHERE User_Name = 'admin');
+  SELECT 0, 'Administrator', 'admin', 'PBKDF2$spJWRkywj8p6RZyXA0XeqZA/fY5/BuHaR6QwTZxZeYZV4vzjH3mYHDICV+ePhMkR', 'Admin' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM ApplicationUser WHERE User_Name = 'admin');
