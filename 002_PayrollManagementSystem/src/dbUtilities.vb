@@ -61,6 +61,16 @@ Public Module dbUtilities
         lblTotal.Text = "Total: " & Format(num_fltr(sqlDT.Compute("SUM(" & totalColumn & ")", "")), "0.00")
     End Sub
 
+    ''' <summary>
+    ''' Shows in the picture box an image file that the user browsed. The file is read whole, so it is not
+    ''' held open, and the image shown before is disposed.
+    ''' </summary>
+    Public Sub ShowImageFile(ByVal picture As PictureBox, ByVal fileName As String)
+        Dim earlierImage As Image = picture.Image
+        picture.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(fileName)))
+        earlierImage?.Dispose()
+    End Sub
+
     Public Function str_repl(ByVal value As String) As String
         Return value.Replace("\", "\\").Replace("'", "''")
     End Function

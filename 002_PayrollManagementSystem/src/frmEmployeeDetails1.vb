@@ -200,9 +200,7 @@ Public Class frmEmployeeDetails1
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
 
-            Dim earlierImage As Image = PictureBox1.Image
-            PictureBox1.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(OpenFileDialog1.FileName)))
-            earlierImage?.Dispose()
+            dbUtilities.ShowImageFile(PictureBox1, OpenFileDialog1.FileName)
             fileExtension = Path.GetExtension(OpenFileDialog1.FileName)
 
 

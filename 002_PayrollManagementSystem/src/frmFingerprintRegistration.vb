@@ -13,9 +13,7 @@ Public Class frmFingerprintRegistration
         OpenFileDialog1.Title = "Browse image"
         OpenFileDialog1.Filter = "Image Files (JPEG,GIF,BMP,PNG)|*.jpg;*.jpeg;*.gif;*.bmp;*.png;"
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            Dim earlierImage As Image = PictureBox1.Image
-            PictureBox1.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(OpenFileDialog1.FileName)))
-            earlierImage?.Dispose()
+            dbUtilities.ShowImageFile(PictureBox1, OpenFileDialog1.FileName)
         End If
     End Sub
 
