@@ -19,4 +19,4 @@ if ! mariadb-admin --socket="$SOCK" ping >/dev/null 2>&1; then
 fi
 mariadb --socket="$SOCK" -e "CREATE USER IF NOT EXISTS 'payroll'@'%' IDENTIFIED BY 'payroll';
   GRANT ALL ON *.* TO 'payroll'@'%'; CREATE DATABASE IF NOT EXISTS payroll;"
-mariadb --socket="$SOCK" payroll < "$ROOT/002_PayrollManagementSystem/src/payroll.sql"
+mariadb --socket="$SOCK" payroll < "$ROOT/PayrollManagementSystem/payroll.sql"

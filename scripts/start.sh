@@ -5,6 +5,6 @@ set -e
 ROOT="$(cd "$(dirname "$0")/.." && pwd)"
 cd "$ROOT"
 bash scripts/mariadb.sh
-dotnet build 002_PayrollManagementSystem/src/PayrollManagementSystem.vbproj -nologo -v q
-cd 002_PayrollManagementSystem/src/bin/Debug/net48
+dotnet build PayrollManagementSystem/PayrollManagementSystem.vbproj -nologo -v q
+cd PayrollManagementSystem/bin/Debug/net48
 MONO_IOMAP=all exec mono PayrollManagementSystem.exe "$@"
