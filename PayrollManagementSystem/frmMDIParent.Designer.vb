@@ -25,28 +25,28 @@ Partial Class frmMDIParent
         Dim ToolTipItem1 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem()
         Me.RibbonControl = New DevExpress.XtraBars.Ribbon.RibbonControl()
         Me.LogOut = New DevExpress.XtraBars.BarButtonItem()
-        Me.BarButtonItem4 = New DevExpress.XtraBars.BarButtonItem()
+        Me.CaptionBarCloseAllWindows = New DevExpress.XtraBars.BarButtonItem()
         Me.CompanyDetails = New DevExpress.XtraBars.BarButtonItem()
         Me.ShiftManagement = New DevExpress.XtraBars.BarButtonItem()
         Me.DepartmentInformation = New DevExpress.XtraBars.BarButtonItem()
         Me.DesignationInformation = New DevExpress.XtraBars.BarButtonItem()
         Me.SkinDropDownButtonItem1 = New DevExpress.XtraBars.SkinDropDownButtonItem()
         Me.SkinPaletteDropDownButtonItem1 = New DevExpress.XtraBars.SkinPaletteDropDownButtonItem()
-        Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
-        Me.BarButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
-        Me.BarButtonItem3 = New DevExpress.XtraBars.BarButtonItem()
+        Me.EmployeeDetails = New DevExpress.XtraBars.BarButtonItem()
+        Me.EmployeeList = New DevExpress.XtraBars.BarButtonItem()
+        Me.CloseAllWindows = New DevExpress.XtraBars.BarButtonItem()
         Me.BarStaticItem1 = New DevExpress.XtraBars.BarStaticItem()
-        Me.BarButtonItem5 = New DevExpress.XtraBars.BarButtonItem()
-        Me.BarButtonItem6 = New DevExpress.XtraBars.BarButtonItem()
-        Me.BarButtonItem7 = New DevExpress.XtraBars.BarButtonItem()
-        Me.BarButtonItem8 = New DevExpress.XtraBars.BarButtonItem()
-        Me.BarButtonItem9 = New DevExpress.XtraBars.BarButtonItem()
-        Me.BarButtonItem10 = New DevExpress.XtraBars.BarButtonItem()
-        Me.BarButtonItem11 = New DevExpress.XtraBars.BarButtonItem()
-        Me.BarButtonItem12 = New DevExpress.XtraBars.BarButtonItem()
-        Me.btyPayslip = New DevExpress.XtraBars.BarButtonItem()
+        Me.ApplicationSetting = New DevExpress.XtraBars.BarButtonItem()
+        Me.AttendanceCard = New DevExpress.XtraBars.BarButtonItem()
+        Me.AttendanceList = New DevExpress.XtraBars.BarButtonItem()
+        Me.LeaveManagement = New DevExpress.XtraBars.BarButtonItem()
+        Me.ListOfAvailedLeave = New DevExpress.XtraBars.BarButtonItem()
+        Me.OvertimeEarnings = New DevExpress.XtraBars.BarButtonItem()
+        Me.OvertimeList = New DevExpress.XtraBars.BarButtonItem()
+        Me.Payroll = New DevExpress.XtraBars.BarButtonItem()
+        Me.Payslip = New DevExpress.XtraBars.BarButtonItem()
         Me.BarStaticItem2 = New DevExpress.XtraBars.BarStaticItem()
-        Me.BarButtonItem13 = New DevExpress.XtraBars.BarButtonItem()
+        Me.ManualAttendance = New DevExpress.XtraBars.BarButtonItem()
         Me.RibbonPage1 = New DevExpress.XtraBars.Ribbon.RibbonPage()
         Me.RibbonPageGroup1 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Me.RibbonPage3 = New DevExpress.XtraBars.Ribbon.RibbonPage()
@@ -66,7 +66,7 @@ Partial Class frmMDIParent
         Me.RibbonStatusBar = New DevExpress.XtraBars.Ribbon.RibbonStatusBar()
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
         Me.ToastNotificationsManager1 = New DevExpress.XtraBars.ToastNotifications.ToastNotificationsManager(Me.components)
-        Me.BarButtonItem14 = New DevExpress.XtraBars.BarButtonItem()
+        Me.UserSetting = New DevExpress.XtraBars.BarButtonItem()
         CType(Me.RibbonControl, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RepositoryItemHypertextLabel1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RepositoryItemHypertextLabel2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -78,9 +78,9 @@ Partial Class frmMDIParent
         'RibbonControl
         '
         Me.RibbonControl.CaptionBarItemLinks.Add(Me.LogOut)
-        Me.RibbonControl.CaptionBarItemLinks.Add(Me.BarButtonItem4)
+        Me.RibbonControl.CaptionBarItemLinks.Add(Me.CaptionBarCloseAllWindows)
         Me.RibbonControl.ExpandCollapseItem.Id = 0
-        Me.RibbonControl.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.LogOut, Me.BarButtonItem4, Me.RibbonControl.ExpandCollapseItem, Me.RibbonControl.SearchEditItem, Me.CompanyDetails, Me.ShiftManagement, Me.DepartmentInformation, Me.DesignationInformation, Me.SkinDropDownButtonItem1, Me.SkinPaletteDropDownButtonItem1, Me.BarButtonItem1, Me.BarButtonItem2, Me.BarButtonItem3, Me.BarStaticItem1, Me.BarButtonItem5, Me.BarButtonItem6, Me.BarButtonItem7, Me.BarButtonItem8, Me.BarButtonItem9, Me.BarButtonItem10, Me.BarButtonItem11, Me.BarButtonItem12, Me.btyPayslip, Me.BarStaticItem2, Me.BarButtonItem13, Me.BarButtonItem14})
+        Me.RibbonControl.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.LogOut, Me.CaptionBarCloseAllWindows, Me.RibbonControl.ExpandCollapseItem, Me.RibbonControl.SearchEditItem, Me.CompanyDetails, Me.ShiftManagement, Me.DepartmentInformation, Me.DesignationInformation, Me.SkinDropDownButtonItem1, Me.SkinPaletteDropDownButtonItem1, Me.EmployeeDetails, Me.EmployeeList, Me.CloseAllWindows, Me.BarStaticItem1, Me.ApplicationSetting, Me.AttendanceCard, Me.AttendanceList, Me.LeaveManagement, Me.ListOfAvailedLeave, Me.OvertimeEarnings, Me.OvertimeList, Me.Payroll, Me.Payslip, Me.BarStaticItem2, Me.ManualAttendance, Me.UserSetting})
         Me.RibbonControl.Location = New System.Drawing.Point(0, 0)
         Me.RibbonControl.MaxItemId = 33
         Me.RibbonControl.Name = "RibbonControl"
@@ -106,13 +106,13 @@ Partial Class frmMDIParent
         SuperToolTip1.Items.Add(ToolTipItem1)
         Me.LogOut.SuperTip = SuperToolTip1
         '
-        'BarButtonItem4
+        'CaptionBarCloseAllWindows
         '
-        Me.BarButtonItem4.Caption = "Close all windoes"
-        Me.BarButtonItem4.Id = 14
-        Me.BarButtonItem4.ImageOptions.Image = CType(resources.GetObject("BarButtonItem4.ImageOptions.Image"), System.Drawing.Image)
-        Me.BarButtonItem4.ImageOptions.LargeImage = CType(resources.GetObject("BarButtonItem4.ImageOptions.LargeImage"), System.Drawing.Image)
-        Me.BarButtonItem4.Name = "BarButtonItem4"
+        Me.CaptionBarCloseAllWindows.Caption = "Close all windoes"
+        Me.CaptionBarCloseAllWindows.Id = 14
+        Me.CaptionBarCloseAllWindows.ImageOptions.Image = CType(resources.GetObject("CaptionBarCloseAllWindows.ImageOptions.Image"), System.Drawing.Image)
+        Me.CaptionBarCloseAllWindows.ImageOptions.LargeImage = CType(resources.GetObject("CaptionBarCloseAllWindows.ImageOptions.LargeImage"), System.Drawing.Image)
+        Me.CaptionBarCloseAllWindows.Name = "CaptionBarCloseAllWindows"
         '
         'CompanyDetails
         '
@@ -157,103 +157,103 @@ Partial Class frmMDIParent
         Me.SkinPaletteDropDownButtonItem1.Id = 10
         Me.SkinPaletteDropDownButtonItem1.Name = "SkinPaletteDropDownButtonItem1"
         '
-        'BarButtonItem1
+        'EmployeeDetails
         '
-        Me.BarButtonItem1.Caption = "Employee Details"
-        Me.BarButtonItem1.Id = 11
-        Me.BarButtonItem1.ImageOptions.Image = CType(resources.GetObject("BarButtonItem1.ImageOptions.Image"), System.Drawing.Image)
-        Me.BarButtonItem1.ImageOptions.LargeImage = CType(resources.GetObject("BarButtonItem1.ImageOptions.LargeImage"), System.Drawing.Image)
-        Me.BarButtonItem1.Name = "BarButtonItem1"
+        Me.EmployeeDetails.Caption = "Employee Details"
+        Me.EmployeeDetails.Id = 11
+        Me.EmployeeDetails.ImageOptions.Image = CType(resources.GetObject("EmployeeDetails.ImageOptions.Image"), System.Drawing.Image)
+        Me.EmployeeDetails.ImageOptions.LargeImage = CType(resources.GetObject("EmployeeDetails.ImageOptions.LargeImage"), System.Drawing.Image)
+        Me.EmployeeDetails.Name = "EmployeeDetails"
         '
-        'BarButtonItem2
+        'EmployeeList
         '
-        Me.BarButtonItem2.Caption = "Employee List"
-        Me.BarButtonItem2.Id = 12
-        Me.BarButtonItem2.ImageOptions.Image = CType(resources.GetObject("BarButtonItem2.ImageOptions.Image"), System.Drawing.Image)
-        Me.BarButtonItem2.ImageOptions.LargeImage = CType(resources.GetObject("BarButtonItem2.ImageOptions.LargeImage"), System.Drawing.Image)
-        Me.BarButtonItem2.Name = "BarButtonItem2"
+        Me.EmployeeList.Caption = "Employee List"
+        Me.EmployeeList.Id = 12
+        Me.EmployeeList.ImageOptions.Image = CType(resources.GetObject("EmployeeList.ImageOptions.Image"), System.Drawing.Image)
+        Me.EmployeeList.ImageOptions.LargeImage = CType(resources.GetObject("EmployeeList.ImageOptions.LargeImage"), System.Drawing.Image)
+        Me.EmployeeList.Name = "EmployeeList"
         '
-        'BarButtonItem3
+        'CloseAllWindows
         '
-        Me.BarButtonItem3.Caption = "Close all windows"
-        Me.BarButtonItem3.Id = 13
-        Me.BarButtonItem3.ImageOptions.Image = CType(resources.GetObject("BarButtonItem3.ImageOptions.Image"), System.Drawing.Image)
-        Me.BarButtonItem3.ImageOptions.LargeImage = CType(resources.GetObject("BarButtonItem3.ImageOptions.LargeImage"), System.Drawing.Image)
-        Me.BarButtonItem3.Name = "BarButtonItem3"
+        Me.CloseAllWindows.Caption = "Close all windows"
+        Me.CloseAllWindows.Id = 13
+        Me.CloseAllWindows.ImageOptions.Image = CType(resources.GetObject("CloseAllWindows.ImageOptions.Image"), System.Drawing.Image)
+        Me.CloseAllWindows.ImageOptions.LargeImage = CType(resources.GetObject("CloseAllWindows.ImageOptions.LargeImage"), System.Drawing.Image)
+        Me.CloseAllWindows.Name = "CloseAllWindows"
         '
         'BarStaticItem1
         '
         Me.BarStaticItem1.Id = 15
         Me.BarStaticItem1.Name = "BarStaticItem1"
         '
-        'BarButtonItem5
+        'ApplicationSetting
         '
-        Me.BarButtonItem5.Caption = "Application Setting"
-        Me.BarButtonItem5.Id = 21
-        Me.BarButtonItem5.ImageOptions.Image = CType(resources.GetObject("BarButtonItem5.ImageOptions.Image"), System.Drawing.Image)
-        Me.BarButtonItem5.ImageOptions.LargeImage = CType(resources.GetObject("BarButtonItem5.ImageOptions.LargeImage"), System.Drawing.Image)
-        Me.BarButtonItem5.Name = "BarButtonItem5"
+        Me.ApplicationSetting.Caption = "Application Setting"
+        Me.ApplicationSetting.Id = 21
+        Me.ApplicationSetting.ImageOptions.Image = CType(resources.GetObject("ApplicationSetting.ImageOptions.Image"), System.Drawing.Image)
+        Me.ApplicationSetting.ImageOptions.LargeImage = CType(resources.GetObject("ApplicationSetting.ImageOptions.LargeImage"), System.Drawing.Image)
+        Me.ApplicationSetting.Name = "ApplicationSetting"
         '
-        'BarButtonItem6
+        'AttendanceCard
         '
-        Me.BarButtonItem6.Caption = "Attendance Card"
-        Me.BarButtonItem6.Id = 22
-        Me.BarButtonItem6.ImageOptions.Image = CType(resources.GetObject("BarButtonItem6.ImageOptions.Image"), System.Drawing.Image)
-        Me.BarButtonItem6.ImageOptions.LargeImage = CType(resources.GetObject("BarButtonItem6.ImageOptions.LargeImage"), System.Drawing.Image)
-        Me.BarButtonItem6.Name = "BarButtonItem6"
+        Me.AttendanceCard.Caption = "Attendance Card"
+        Me.AttendanceCard.Id = 22
+        Me.AttendanceCard.ImageOptions.Image = CType(resources.GetObject("AttendanceCard.ImageOptions.Image"), System.Drawing.Image)
+        Me.AttendanceCard.ImageOptions.LargeImage = CType(resources.GetObject("AttendanceCard.ImageOptions.LargeImage"), System.Drawing.Image)
+        Me.AttendanceCard.Name = "AttendanceCard"
         '
-        'BarButtonItem7
+        'AttendanceList
         '
-        Me.BarButtonItem7.Caption = "Attendance List"
-        Me.BarButtonItem7.Id = 23
-        Me.BarButtonItem7.ImageOptions.Image = CType(resources.GetObject("BarButtonItem7.ImageOptions.Image"), System.Drawing.Image)
-        Me.BarButtonItem7.ImageOptions.LargeImage = CType(resources.GetObject("BarButtonItem7.ImageOptions.LargeImage"), System.Drawing.Image)
-        Me.BarButtonItem7.Name = "BarButtonItem7"
+        Me.AttendanceList.Caption = "Attendance List"
+        Me.AttendanceList.Id = 23
+        Me.AttendanceList.ImageOptions.Image = CType(resources.GetObject("AttendanceList.ImageOptions.Image"), System.Drawing.Image)
+        Me.AttendanceList.ImageOptions.LargeImage = CType(resources.GetObject("AttendanceList.ImageOptions.LargeImage"), System.Drawing.Image)
+        Me.AttendanceList.Name = "AttendanceList"
         '
-        'BarButtonItem8
+        'LeaveManagement
         '
-        Me.BarButtonItem8.Caption = "Leave"
-        Me.BarButtonItem8.Id = 24
-        Me.BarButtonItem8.ImageOptions.Image = CType(resources.GetObject("BarButtonItem8.ImageOptions.Image"), System.Drawing.Image)
-        Me.BarButtonItem8.ImageOptions.LargeImage = CType(resources.GetObject("BarButtonItem8.ImageOptions.LargeImage"), System.Drawing.Image)
-        Me.BarButtonItem8.Name = "BarButtonItem8"
+        Me.LeaveManagement.Caption = "Leave"
+        Me.LeaveManagement.Id = 24
+        Me.LeaveManagement.ImageOptions.Image = CType(resources.GetObject("LeaveManagement.ImageOptions.Image"), System.Drawing.Image)
+        Me.LeaveManagement.ImageOptions.LargeImage = CType(resources.GetObject("LeaveManagement.ImageOptions.LargeImage"), System.Drawing.Image)
+        Me.LeaveManagement.Name = "LeaveManagement"
         '
-        'BarButtonItem9
+        'ListOfAvailedLeave
         '
-        Me.BarButtonItem9.Caption = "List of Availed Leave"
-        Me.BarButtonItem9.Id = 25
-        Me.BarButtonItem9.ImageOptions.Image = CType(resources.GetObject("BarButtonItem9.ImageOptions.Image"), System.Drawing.Image)
-        Me.BarButtonItem9.ImageOptions.LargeImage = CType(resources.GetObject("BarButtonItem9.ImageOptions.LargeImage"), System.Drawing.Image)
-        Me.BarButtonItem9.Name = "BarButtonItem9"
+        Me.ListOfAvailedLeave.Caption = "List of Availed Leave"
+        Me.ListOfAvailedLeave.Id = 25
+        Me.ListOfAvailedLeave.ImageOptions.Image = CType(resources.GetObject("ListOfAvailedLeave.ImageOptions.Image"), System.Drawing.Image)
+        Me.ListOfAvailedLeave.ImageOptions.LargeImage = CType(resources.GetObject("ListOfAvailedLeave.ImageOptions.LargeImage"), System.Drawing.Image)
+        Me.ListOfAvailedLeave.Name = "ListOfAvailedLeave"
         '
-        'BarButtonItem10
+        'OvertimeEarnings
         '
-        Me.BarButtonItem10.Caption = "Overtime"
-        Me.BarButtonItem10.Id = 26
-        Me.BarButtonItem10.ImageOptions.SvgImage = CType(resources.GetObject("BarButtonItem10.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
-        Me.BarButtonItem10.Name = "BarButtonItem10"
+        Me.OvertimeEarnings.Caption = "Overtime"
+        Me.OvertimeEarnings.Id = 26
+        Me.OvertimeEarnings.ImageOptions.SvgImage = CType(resources.GetObject("OvertimeEarnings.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.OvertimeEarnings.Name = "OvertimeEarnings"
         '
-        'BarButtonItem11
+        'OvertimeList
         '
-        Me.BarButtonItem11.Caption = "Overtime List"
-        Me.BarButtonItem11.Id = 27
-        Me.BarButtonItem11.ImageOptions.SvgImage = CType(resources.GetObject("BarButtonItem11.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
-        Me.BarButtonItem11.Name = "BarButtonItem11"
+        Me.OvertimeList.Caption = "Overtime List"
+        Me.OvertimeList.Id = 27
+        Me.OvertimeList.ImageOptions.SvgImage = CType(resources.GetObject("OvertimeList.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.OvertimeList.Name = "OvertimeList"
         '
-        'BarButtonItem12
+        'Payroll
         '
-        Me.BarButtonItem12.Caption = "Payroll"
-        Me.BarButtonItem12.Id = 28
-        Me.BarButtonItem12.ImageOptions.SvgImage = CType(resources.GetObject("BarButtonItem12.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
-        Me.BarButtonItem12.Name = "BarButtonItem12"
+        Me.Payroll.Caption = "Payroll"
+        Me.Payroll.Id = 28
+        Me.Payroll.ImageOptions.SvgImage = CType(resources.GetObject("Payroll.ImageOptions.SvgImage"), DevExpress.Utils.Svg.SvgImage)
+        Me.Payroll.Name = "Payroll"
         '
-        'btyPayslip
+        'Payslip
         '
-        Me.btyPayslip.Caption = "Payslip"
-        Me.btyPayslip.Id = 29
-        Me.btyPayslip.ImageOptions.Image = CType(resources.GetObject("btyPayslip.ImageOptions.Image"), System.Drawing.Image)
-        Me.btyPayslip.ImageOptions.LargeImage = CType(resources.GetObject("btyPayslip.ImageOptions.LargeImage"), System.Drawing.Image)
-        Me.btyPayslip.Name = "btyPayslip"
+        Me.Payslip.Caption = "Payslip"
+        Me.Payslip.Id = 29
+        Me.Payslip.ImageOptions.Image = CType(resources.GetObject("Payslip.ImageOptions.Image"), System.Drawing.Image)
+        Me.Payslip.ImageOptions.LargeImage = CType(resources.GetObject("Payslip.ImageOptions.LargeImage"), System.Drawing.Image)
+        Me.Payslip.Name = "Payslip"
         '
         'BarStaticItem2
         '
@@ -261,13 +261,13 @@ Partial Class frmMDIParent
         Me.BarStaticItem2.Id = 30
         Me.BarStaticItem2.Name = "BarStaticItem2"
         '
-        'BarButtonItem13
+        'ManualAttendance
         '
-        Me.BarButtonItem13.Caption = "Manual Attendance"
-        Me.BarButtonItem13.Id = 31
-        Me.BarButtonItem13.ImageOptions.Image = CType(resources.GetObject("BarButtonItem13.ImageOptions.Image"), System.Drawing.Image)
-        Me.BarButtonItem13.ImageOptions.LargeImage = CType(resources.GetObject("BarButtonItem13.ImageOptions.LargeImage"), System.Drawing.Image)
-        Me.BarButtonItem13.Name = "BarButtonItem13"
+        Me.ManualAttendance.Caption = "Manual Attendance"
+        Me.ManualAttendance.Id = 31
+        Me.ManualAttendance.ImageOptions.Image = CType(resources.GetObject("ManualAttendance.ImageOptions.Image"), System.Drawing.Image)
+        Me.ManualAttendance.ImageOptions.LargeImage = CType(resources.GetObject("ManualAttendance.ImageOptions.LargeImage"), System.Drawing.Image)
+        Me.ManualAttendance.Name = "ManualAttendance"
         '
         'RibbonPage1
         '
@@ -292,30 +292,30 @@ Partial Class frmMDIParent
         '
         'RibbonPageGroup3
         '
-        Me.RibbonPageGroup3.ItemLinks.Add(Me.BarButtonItem1)
-        Me.RibbonPageGroup3.ItemLinks.Add(Me.BarButtonItem2)
+        Me.RibbonPageGroup3.ItemLinks.Add(Me.EmployeeDetails)
+        Me.RibbonPageGroup3.ItemLinks.Add(Me.EmployeeList)
         Me.RibbonPageGroup3.Name = "RibbonPageGroup3"
         Me.RibbonPageGroup3.Text = "RibbonPageGroup3"
         '
         'RibbonPageGroup5
         '
-        Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem6)
-        Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem7)
-        Me.RibbonPageGroup5.ItemLinks.Add(Me.BarButtonItem13)
+        Me.RibbonPageGroup5.ItemLinks.Add(Me.AttendanceCard)
+        Me.RibbonPageGroup5.ItemLinks.Add(Me.AttendanceList)
+        Me.RibbonPageGroup5.ItemLinks.Add(Me.ManualAttendance)
         Me.RibbonPageGroup5.Name = "RibbonPageGroup5"
         Me.RibbonPageGroup5.Text = "RibbonPageGroup5"
         '
         'RibbonPageGroup6
         '
-        Me.RibbonPageGroup6.ItemLinks.Add(Me.BarButtonItem8)
-        Me.RibbonPageGroup6.ItemLinks.Add(Me.BarButtonItem9)
+        Me.RibbonPageGroup6.ItemLinks.Add(Me.LeaveManagement)
+        Me.RibbonPageGroup6.ItemLinks.Add(Me.ListOfAvailedLeave)
         Me.RibbonPageGroup6.Name = "RibbonPageGroup6"
         Me.RibbonPageGroup6.Text = "RibbonPageGroup6"
         '
         'RibbonPageGroup7
         '
-        Me.RibbonPageGroup7.ItemLinks.Add(Me.BarButtonItem10)
-        Me.RibbonPageGroup7.ItemLinks.Add(Me.BarButtonItem11)
+        Me.RibbonPageGroup7.ItemLinks.Add(Me.OvertimeEarnings)
+        Me.RibbonPageGroup7.ItemLinks.Add(Me.OvertimeList)
         Me.RibbonPageGroup7.Name = "RibbonPageGroup7"
         Me.RibbonPageGroup7.Text = "RibbonPageGroup7"
         '
@@ -327,8 +327,8 @@ Partial Class frmMDIParent
         '
         'RibbonPageGroup8
         '
-        Me.RibbonPageGroup8.ItemLinks.Add(Me.BarButtonItem12)
-        Me.RibbonPageGroup8.ItemLinks.Add(Me.btyPayslip)
+        Me.RibbonPageGroup8.ItemLinks.Add(Me.Payroll)
+        Me.RibbonPageGroup8.ItemLinks.Add(Me.Payslip)
         Me.RibbonPageGroup8.Name = "RibbonPageGroup8"
         Me.RibbonPageGroup8.Text = "RibbonPageGroup8"
         '
@@ -347,9 +347,9 @@ Partial Class frmMDIParent
         '
         'RibbonPageGroup4
         '
-        Me.RibbonPageGroup4.ItemLinks.Add(Me.BarButtonItem3)
-        Me.RibbonPageGroup4.ItemLinks.Add(Me.BarButtonItem5)
-        Me.RibbonPageGroup4.ItemLinks.Add(Me.BarButtonItem14)
+        Me.RibbonPageGroup4.ItemLinks.Add(Me.CloseAllWindows)
+        Me.RibbonPageGroup4.ItemLinks.Add(Me.ApplicationSetting)
+        Me.RibbonPageGroup4.ItemLinks.Add(Me.UserSetting)
         Me.RibbonPageGroup4.Name = "RibbonPageGroup4"
         Me.RibbonPageGroup4.Text = "RibbonPageGroup4"
         '
@@ -385,13 +385,13 @@ Partial Class frmMDIParent
         Me.ToastNotificationsManager1.ApplicationId = "74437357-e0bd-4a5b-8949-d5b02b0a92f6"
         Me.ToastNotificationsManager1.Notifications.AddRange(New DevExpress.XtraBars.ToastNotifications.IToastNotificationProperties() {New DevExpress.XtraBars.ToastNotifications.ToastNotification("4c9ea167-03c7-48a2-86ef-d2b24165904f", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Pellentesque lacinia tellus eget volutpat", "Lorem ipsum dolor sit amet, consectetur adipisicing elit, sed do eiusmod tempor incididunt ut labore et dolore magna aliqua.", "Lorem ipsum dolor sit amet, consectetur adipisicing elit, sed do eiusmod tempor incididunt ut labore et dolore magna aliqua.", Nothing, DevExpress.XtraBars.ToastNotifications.ToastNotificationSound.Default, DevExpress.XtraBars.ToastNotifications.ToastNotificationDuration.[Default], Nothing, DevExpress.XtraBars.ToastNotifications.AppLogoCrop.None, DevExpress.XtraBars.ToastNotifications.ToastNotificationTemplate.ToastText04)})
         '
-        'BarButtonItem14
+        'UserSetting
         '
-        Me.BarButtonItem14.Caption = "User setting"
-        Me.BarButtonItem14.Id = 32
-        Me.BarButtonItem14.ImageOptions.Image = CType(resources.GetObject("BarButtonItem14.ImageOptions.Image"), System.Drawing.Image)
-        Me.BarButtonItem14.ImageOptions.LargeImage = CType(resources.GetObject("BarButtonItem14.ImageOptions.LargeImage"), System.Drawing.Image)
-        Me.BarButtonItem14.Name = "BarButtonItem14"
+        Me.UserSetting.Caption = "User setting"
+        Me.UserSetting.Id = 32
+        Me.UserSetting.ImageOptions.Image = CType(resources.GetObject("UserSetting.ImageOptions.Image"), System.Drawing.Image)
+        Me.UserSetting.ImageOptions.LargeImage = CType(resources.GetObject("UserSetting.ImageOptions.LargeImage"), System.Drawing.Image)
+        Me.UserSetting.Name = "UserSetting"
         '
         'frmMDIParent
         '
@@ -432,33 +432,33 @@ Partial Class frmMDIParent
     Friend WithEvents SkinPaletteDropDownButtonItem1 As DevExpress.XtraBars.SkinPaletteDropDownButtonItem
     Friend WithEvents RibbonPage3 As DevExpress.XtraBars.Ribbon.RibbonPage
     Friend WithEvents RibbonPageGroup3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents EmployeeDetails As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents EmployeeList As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CloseAllWindows As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CaptionBarCloseAllWindows As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
     Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
     Friend WithEvents RepositoryItemHypertextLabel1 As DevExpress.XtraEditors.Repository.RepositoryItemHypertextLabel
     Friend WithEvents RepositoryItemHypertextLabel2 As DevExpress.XtraEditors.Repository.RepositoryItemHypertextLabel
     Friend WithEvents RepositoryItemHypertextLabel3 As DevExpress.XtraEditors.Repository.RepositoryItemHypertextLabel
     Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ApplicationSetting As DevExpress.XtraBars.BarButtonItem
     Private WithEvents ToastNotificationsManager1 As DevExpress.XtraBars.ToastNotifications.ToastNotificationsManager
-    Friend WithEvents BarButtonItem6 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AttendanceCard As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents RibbonPageGroup5 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AttendanceList As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents LeaveManagement As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents RibbonPageGroup6 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents BarButtonItem9 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ListOfAvailedLeave As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents OvertimeEarnings As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents RibbonPageGroup7 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents BarButtonItem11 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem12 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents OvertimeList As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Payroll As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents RibbonPage4 As DevExpress.XtraBars.Ribbon.RibbonPage
     Friend WithEvents RibbonPageGroup8 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents btyPayslip As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Payslip As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BarStaticItem2 As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents BarButtonItem13 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem14 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ManualAttendance As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents UserSetting As DevExpress.XtraBars.BarButtonItem
 End Class

@@ -40,22 +40,22 @@ Public Class frmMDIParent
         frmDesignation1.Show()
     End Sub
 
-    Private Sub BarButtonItem1_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem1.ItemClick
+    Private Sub EmployeeDetails_ItemClick(sender As Object, e As ItemClickEventArgs) Handles EmployeeDetails.ItemClick
         frmEmployeeDetails1.MdiParent = Me
         frmEmployeeDetails1.Show()
     End Sub
 
-    Private Sub BarButtonItem2_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem2.ItemClick
+    Private Sub EmployeeList_ItemClick(sender As Object, e As ItemClickEventArgs) Handles EmployeeList.ItemClick
         frmEmployeeList.MdiParent = Me
         frmEmployeeList.Show()
     End Sub
 
-    Private Sub BarButtonItem3_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem3.ItemClick
+    Private Sub CloseAllWindows_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CloseAllWindows.ItemClick
         For Each sfrm As Form In Me.MdiChildren
             sfrm.Close()
         Next
     End Sub
-    Private Sub BarButtonItem4_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick
+    Private Sub CaptionBarCloseAllWindows_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CaptionBarCloseAllWindows.ItemClick
         For Each sfrm As Form In Me.MdiChildren
             sfrm.Close()
         Next
@@ -122,42 +122,42 @@ Public Class frmMDIParent
 
     End Sub
 
-    Private Sub BarButtonItem6_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem6.ItemClick
+    Private Sub AttendanceCard_ItemClick(sender As Object, e As ItemClickEventArgs) Handles AttendanceCard.ItemClick
         frmAttendanceCard1.MdiParent = Me
         frmAttendanceCard1.Show()
     End Sub
 
-    Private Sub BarButtonItem7_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem7.ItemClick
+    Private Sub AttendanceList_ItemClick(sender As Object, e As ItemClickEventArgs) Handles AttendanceList.ItemClick
         frmAttendanceList1.MdiParent = Me
         frmAttendanceList1.Show()
     End Sub
 
-    Private Sub BarButtonItem8_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem8.ItemClick
+    Private Sub LeaveManagement_ItemClick(sender As Object, e As ItemClickEventArgs) Handles LeaveManagement.ItemClick
         frmLeave1.MdiParent = Me
         frmLeave1.Show()
     End Sub
 
-    Private Sub BarButtonItem9_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem9.ItemClick
+    Private Sub ListOfAvailedLeave_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ListOfAvailedLeave.ItemClick
         frmListOfAvailedLeave1.MdiParent = Me
         frmListOfAvailedLeave1.Show()
     End Sub
 
-    Private Sub BarButtonItem10_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem10.ItemClick
+    Private Sub OvertimeEarnings_ItemClick(sender As Object, e As ItemClickEventArgs) Handles OvertimeEarnings.ItemClick
         frmOvertime1.MdiParent = Me
         frmOvertime1.Show()
     End Sub
 
-    Private Sub BarButtonItem11_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem11.ItemClick
+    Private Sub OvertimeList_ItemClick(sender As Object, e As ItemClickEventArgs) Handles OvertimeList.ItemClick
         frmListOfOvertimeEarnings1.MdiParent = Me
         frmListOfOvertimeEarnings1.Show()
     End Sub
 
-    Private Sub BarButtonItem12_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem12.ItemClick
+    Private Sub Payroll_ItemClick(sender As Object, e As ItemClickEventArgs) Handles Payroll.ItemClick
         frmPayroll1.MdiParent = Me
         frmPayroll1.Show()
     End Sub
 
-    Private Sub btyPayslip_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btyPayslip.ItemClick
+    Private Sub Payslip_ItemClick(sender As Object, e As ItemClickEventArgs) Handles Payslip.ItemClick
         frmPayslip1.MdiParent = Me
         frmPayslip1.Show()
     End Sub
@@ -166,12 +166,12 @@ Public Class frmMDIParent
 
     End Sub
 
-    Private Sub BarButtonItem5_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem5.ItemClick
+    Private Sub ApplicationSetting_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplicationSetting.ItemClick
         frmSetting.MdiParent = Me
         frmSetting.Show()
     End Sub
 
-    Private Sub BarButtonItem13_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem13.ItemClick
+    Private Sub ManualAttendance_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ManualAttendance.ItemClick
         frmManualAttendance1.MdiParent = Me
         frmManualAttendance1.Show()
     End Sub
@@ -180,7 +180,7 @@ Public Class frmMDIParent
         Me.Close()
     End Sub
 
-    Private Sub BarButtonItem14_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem14.ItemClick
+    Private Sub UserSetting_ItemClick(sender As Object, e As ItemClickEventArgs) Handles UserSetting.ItemClick
         frmApplicationUser1.MdiParent = Me
         frmApplicationUser1.Show()
     End Sub

@@ -26,7 +26,7 @@ Partial Class frmMDIParent1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMDIParent1))
         Me.MenuStrip = New System.Windows.Forms.MenuStrip()
         Me.FileMenu = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ViewMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CompanyInformationMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.CompanyDetailsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripSeparator()
         Me.ShiftManagementToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -56,17 +56,17 @@ Partial Class frmMDIParent1
         Me.ListOfDeductionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripSeparator()
         Me.CashAdvanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ListOfAllowancesToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ListOfCashAdvanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ListOfEmployeesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem11 = New System.Windows.Forms.ToolStripSeparator()
-        Me.AttendanceToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AttendanceReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem12 = New System.Windows.Forms.ToolStripSeparator()
         Me.AllowanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem13 = New System.Windows.Forms.ToolStripSeparator()
         Me.OvertimeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolsMenu = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UserInformationMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ApplicationUserToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ChangePasswordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WindowsMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.CloseAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -88,7 +88,7 @@ Partial Class frmMDIParent1
         Me.btnList = New System.Windows.Forms.Button()
         Me.btnEmployee = New System.Windows.Forms.Button()
         Me.btnCompany = New System.Windows.Forms.Button()
-        Me.PrintSetupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LogOutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsslUserFullName = New System.Windows.Forms.ToolStripStatusLabel()
         Me.MenuStrip.SuspendLayout()
@@ -101,7 +101,7 @@ Partial Class frmMDIParent1
         '
         Me.MenuStrip.BackColor = System.Drawing.Color.FromArgb(CType(CType(151, Byte), Integer), CType(CType(222, Byte), Integer), CType(CType(249, Byte), Integer))
         Me.MenuStrip.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenu, Me.ViewMenu, Me.ManageEmployeeMenu, Me.ReportsToolStripMenuItem, Me.ToolsMenu, Me.WindowsMenu, Me.HelpMenu})
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenu, Me.CompanyInformationMenu, Me.ManageEmployeeMenu, Me.ReportsToolStripMenuItem, Me.UserInformationMenu, Me.WindowsMenu, Me.HelpMenu})
         Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip.MdiWindowListItem = Me.WindowsMenu
         Me.MenuStrip.Name = "MenuStrip"
@@ -111,18 +111,18 @@ Partial Class frmMDIParent1
         '
         'FileMenu
         '
-        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintSetupToolStripMenuItem})
+        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LogOutToolStripMenuItem})
         Me.FileMenu.ImageTransparentColor = System.Drawing.SystemColors.ActiveBorder
         Me.FileMenu.Name = "FileMenu"
         Me.FileMenu.Size = New System.Drawing.Size(39, 21)
         Me.FileMenu.Text = "&File"
         '
-        'ViewMenu
+        'CompanyInformationMenu
         '
-        Me.ViewMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CompanyDetailsToolStripMenuItem, Me.ToolStripMenuItem6, Me.ShiftManagementToolStripMenuItem, Me.ToolStripMenuItem7, Me.DepartmentInformationToolStripMenuItem, Me.ToolStripMenuItem8, Me.DesignationToolStripMenuItem})
-        Me.ViewMenu.Name = "ViewMenu"
-        Me.ViewMenu.Size = New System.Drawing.Size(146, 21)
-        Me.ViewMenu.Text = "Company Information"
+        Me.CompanyInformationMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CompanyDetailsToolStripMenuItem, Me.ToolStripMenuItem6, Me.ShiftManagementToolStripMenuItem, Me.ToolStripMenuItem7, Me.DepartmentInformationToolStripMenuItem, Me.ToolStripMenuItem8, Me.DesignationToolStripMenuItem})
+        Me.CompanyInformationMenu.Name = "CompanyInformationMenu"
+        Me.CompanyInformationMenu.Size = New System.Drawing.Size(146, 21)
+        Me.CompanyInformationMenu.Text = "Company Information"
         '
         'CompanyDetailsToolStripMenuItem
         '
@@ -165,7 +165,7 @@ Partial Class frmMDIParent1
         '
         'ManageEmployeeMenu
         '
-        Me.ManageEmployeeMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EmployeeDetailsToolStripMenuItem, Me.AttendanceCardToolStripMenuItem, Me.FingerprintToolStripMenuItem, Me.EmployeeListToolStripMenuItem, Me.ToolStripMenuItem10, Me.AttendanceToolStripMenuItem, Me.AttendanceListToolStripMenuItem, Me.ToolStripMenuItem1, Me.LeaveManagementToolStripMenuItem, Me.ListOfAvailedLeaveToolStripMenuItem, Me.ToolStripMenuItem2, Me.OvertimeEarningsToolStripMenuItem, Me.ListOfOvertimeEarningsToolStripMenuItem, Me.ToolStripMenuItem3, Me.AllowancesToolStripMenuItem, Me.ListOfAllowancesToolStripMenuItem, Me.ToolStripMenuItem4, Me.DeductionsToolStripMenuItem, Me.ListOfDeductionsToolStripMenuItem, Me.ToolStripMenuItem5, Me.CashAdvanceToolStripMenuItem, Me.ListOfAllowancesToolStripMenuItem1})
+        Me.ManageEmployeeMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EmployeeDetailsToolStripMenuItem, Me.AttendanceCardToolStripMenuItem, Me.FingerprintToolStripMenuItem, Me.EmployeeListToolStripMenuItem, Me.ToolStripMenuItem10, Me.AttendanceToolStripMenuItem, Me.AttendanceListToolStripMenuItem, Me.ToolStripMenuItem1, Me.LeaveManagementToolStripMenuItem, Me.ListOfAvailedLeaveToolStripMenuItem, Me.ToolStripMenuItem2, Me.OvertimeEarningsToolStripMenuItem, Me.ListOfOvertimeEarningsToolStripMenuItem, Me.ToolStripMenuItem3, Me.AllowancesToolStripMenuItem, Me.ListOfAllowancesToolStripMenuItem, Me.ToolStripMenuItem4, Me.DeductionsToolStripMenuItem, Me.ListOfDeductionsToolStripMenuItem, Me.ToolStripMenuItem5, Me.CashAdvanceToolStripMenuItem, Me.ListOfCashAdvanceToolStripMenuItem})
         Me.ManageEmployeeMenu.Name = "ManageEmployeeMenu"
         Me.ManageEmployeeMenu.Size = New System.Drawing.Size(129, 21)
         Me.ManageEmployeeMenu.Text = "Manage Employee"
@@ -290,15 +290,15 @@ Partial Class frmMDIParent1
         Me.CashAdvanceToolStripMenuItem.Size = New System.Drawing.Size(222, 22)
         Me.CashAdvanceToolStripMenuItem.Text = "Cash Advance"
         '
-        'ListOfAllowancesToolStripMenuItem1
+        'ListOfCashAdvanceToolStripMenuItem
         '
-        Me.ListOfAllowancesToolStripMenuItem1.Name = "ListOfAllowancesToolStripMenuItem1"
-        Me.ListOfAllowancesToolStripMenuItem1.Size = New System.Drawing.Size(222, 22)
-        Me.ListOfAllowancesToolStripMenuItem1.Text = "List of Cash Advance"
+        Me.ListOfCashAdvanceToolStripMenuItem.Name = "ListOfCashAdvanceToolStripMenuItem"
+        Me.ListOfCashAdvanceToolStripMenuItem.Size = New System.Drawing.Size(222, 22)
+        Me.ListOfCashAdvanceToolStripMenuItem.Text = "List of Cash Advance"
         '
         'ReportsToolStripMenuItem
         '
-        Me.ReportsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ListOfEmployeesToolStripMenuItem, Me.ToolStripMenuItem11, Me.AttendanceToolStripMenuItem1, Me.ToolStripMenuItem12, Me.AllowanceToolStripMenuItem, Me.ToolStripMenuItem13, Me.OvertimeToolStripMenuItem})
+        Me.ReportsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ListOfEmployeesToolStripMenuItem, Me.ToolStripMenuItem11, Me.AttendanceReportToolStripMenuItem, Me.ToolStripMenuItem12, Me.AllowanceToolStripMenuItem, Me.ToolStripMenuItem13, Me.OvertimeToolStripMenuItem})
         Me.ReportsToolStripMenuItem.Name = "ReportsToolStripMenuItem"
         Me.ReportsToolStripMenuItem.Size = New System.Drawing.Size(66, 21)
         Me.ReportsToolStripMenuItem.Text = "Reports"
@@ -314,11 +314,11 @@ Partial Class frmMDIParent1
         Me.ToolStripMenuItem11.Name = "ToolStripMenuItem11"
         Me.ToolStripMenuItem11.Size = New System.Drawing.Size(175, 6)
         '
-        'AttendanceToolStripMenuItem1
+        'AttendanceReportToolStripMenuItem
         '
-        Me.AttendanceToolStripMenuItem1.Name = "AttendanceToolStripMenuItem1"
-        Me.AttendanceToolStripMenuItem1.Size = New System.Drawing.Size(178, 22)
-        Me.AttendanceToolStripMenuItem1.Text = "Attendance"
+        Me.AttendanceReportToolStripMenuItem.Name = "AttendanceReportToolStripMenuItem"
+        Me.AttendanceReportToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
+        Me.AttendanceReportToolStripMenuItem.Text = "Attendance"
         '
         'ToolStripMenuItem12
         '
@@ -342,18 +342,18 @@ Partial Class frmMDIParent1
         Me.OvertimeToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
         Me.OvertimeToolStripMenuItem.Text = "Overtime"
         '
-        'ToolsMenu
+        'UserInformationMenu
         '
-        Me.ToolsMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OptionsToolStripMenuItem, Me.ChangePasswordToolStripMenuItem})
-        Me.ToolsMenu.Name = "ToolsMenu"
-        Me.ToolsMenu.Size = New System.Drawing.Size(118, 21)
-        Me.ToolsMenu.Text = "User Information"
+        Me.UserInformationMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ApplicationUserToolStripMenuItem, Me.ChangePasswordToolStripMenuItem})
+        Me.UserInformationMenu.Name = "UserInformationMenu"
+        Me.UserInformationMenu.Size = New System.Drawing.Size(118, 21)
+        Me.UserInformationMenu.Text = "User Information"
         '
-        'OptionsToolStripMenuItem
+        'ApplicationUserToolStripMenuItem
         '
-        Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
-        Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
-        Me.OptionsToolStripMenuItem.Text = "Application User"
+        Me.ApplicationUserToolStripMenuItem.Name = "ApplicationUserToolStripMenuItem"
+        Me.ApplicationUserToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.ApplicationUserToolStripMenuItem.Text = "Application User"
         '
         'ChangePasswordToolStripMenuItem
         '
@@ -671,12 +671,12 @@ Partial Class frmMDIParent1
         Me.btnCompany.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.btnCompany.UseVisualStyleBackColor = False
         '
-        'PrintSetupToolStripMenuItem
+        'LogOutToolStripMenuItem
         '
-        Me.PrintSetupToolStripMenuItem.Image = My.Resources.Resources._10233_Logout_WF
-        Me.PrintSetupToolStripMenuItem.Name = "PrintSetupToolStripMenuItem"
-        Me.PrintSetupToolStripMenuItem.Size = New System.Drawing.Size(119, 22)
-        Me.PrintSetupToolStripMenuItem.Text = "LogOut"
+        Me.LogOutToolStripMenuItem.Image = My.Resources.Resources._10233_Logout_WF
+        Me.LogOutToolStripMenuItem.Name = "LogOutToolStripMenuItem"
+        Me.LogOutToolStripMenuItem.Size = New System.Drawing.Size(119, 22)
+        Me.LogOutToolStripMenuItem.Text = "LogOut"
         '
         'AboutToolStripMenuItem
         '
@@ -724,13 +724,13 @@ Partial Class frmMDIParent1
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CloseAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WindowsMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ApplicationUserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsslUserFullName As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
     Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
     Friend WithEvents ManageEmployeeMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ViewMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompanyInformationMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UserInformationMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents btnCompany As System.Windows.Forms.Button
@@ -769,8 +769,8 @@ Partial Class frmMDIParent1
     Friend WithEvents DesignationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents FileMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PrintSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ListOfAllowancesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LogOutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListOfCashAdvanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FingerprintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AttendanceCardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripSeparator
@@ -780,7 +780,7 @@ Partial Class frmMDIParent1
     Friend WithEvents ReportsToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ListOfEmployeesToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem11 As ToolStripSeparator
-    Friend WithEvents AttendanceToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents AttendanceReportToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem12 As ToolStripSeparator
     Friend WithEvents AllowanceToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem13 As ToolStripSeparator

@@ -53,7 +53,7 @@ Public Class frmMDIParent1
         frmEmployeeDetails1.Show()
     End Sub
 
-    Private Sub frmMDIParent_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMDIParent1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Runs on Load, before any button or menu handler can fire, so every child form opens
         ' after this call.
@@ -159,7 +159,7 @@ Public Class frmMDIParent1
         frmCash.Show()
     End Sub
 
-    Private Sub OptionsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OptionsToolStripMenuItem.Click
+    Private Sub ApplicationUserToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ApplicationUserToolStripMenuItem.Click
         frmApplicationUser1.MdiParent = Me
         frmApplicationUser1.Show()
     End Sub
@@ -189,16 +189,15 @@ Public Class frmMDIParent1
     ''' Runs on every close, including LogOut: the sign-in form is shown before this window is
     ''' hidden. The close is not cancelled here.
     ''' </summary>
-    Private Sub frmMDIParent_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmMDIParent1_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
         frmLogIn.Show()
         Me.Visible = False
     End Sub
 
     ''' <summary>
-    ''' This item's caption is "LogOut". Closing goes through the Closing handler, which returns to
-    ''' sign-in.
+    ''' Closing goes through the Closing handler, which returns to sign-in.
     ''' </summary>
-    Private Sub PrintSetupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintSetupToolStripMenuItem.Click
+    Private Sub LogOutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LogOutToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -207,11 +206,7 @@ Public Class frmMDIParent1
         frmListOfOvertimeEarnings1.Show()
     End Sub
 
-    ''' <summary>
-    ''' Despite the name, this item is captioned "List of Cash Advance" and opens the cash advance
-    ''' list.
-    ''' </summary>
-    Private Sub ListOfAllowancesToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ListOfAllowancesToolStripMenuItem1.Click
+    Private Sub ListOfCashAdvanceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ListOfCashAdvanceToolStripMenuItem.Click
         frmListOfCashAdvance.MdiParent = Me
         frmListOfCashAdvance.Show()
     End Sub
@@ -249,10 +244,7 @@ Public Class frmMDIParent1
         frmReportListOfEmployees.Show()
     End Sub
 
-    ''' <summary>
-    ''' This is the Attendance item under Reports, not the one under Manage Employee.
-    ''' </summary>
-    Private Sub AttendanceToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles AttendanceToolStripMenuItem1.Click
+    Private Sub AttendanceReportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AttendanceReportToolStripMenuItem.Click
         frmReportAttendance.MdiParent = Me
         frmReportAttendance.Show()
     End Sub
@@ -285,7 +277,7 @@ Public Class frmMDIParent1
     ''' <summary>
     ''' Clicking this header only opens its drop-down, and this handler adds nothing.
     ''' </summary>
-    Private Sub ViewMenu_Click(sender As Object, e As EventArgs) Handles ViewMenu.Click
+    Private Sub CompanyInformationMenu_Click(sender As Object, e As EventArgs) Handles CompanyInformationMenu.Click
 
     End Sub
 

@@ -12,7 +12,7 @@ Public Class AttendanceLeaveTests
     Public Sub ManualAttendanceRecordsTimeInAndOutOnTheDate()
         Dim id As Long = AddEmployee("E1", "Ann Lee")
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem13.PerformClick()
+        Forms.frmMDIParent.ManualAttendance.PerformClick()
         Dim form = OpenForm(Of frmManualAttendance1)()
         Assert.Same(Forms.frmMDIParent, form.MdiParent)
         form.cmbEmployee.SelectedValue = id
@@ -50,7 +50,7 @@ Public Class AttendanceLeaveTests
     Public Sub LeaveRecordsTheDaysCountingBothEnds()
         Dim id As Long = AddEmployee("E1", "Ann Lee")
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem8.PerformClick()
+        Forms.frmMDIParent.LeaveManagement.PerformClick()
         Dim form = OpenForm(Of frmLeave1)()
         Assert.Same(Forms.frmMDIParent, form.MdiParent)
         form.cmbEmployee.SelectedValue = id
@@ -71,7 +71,7 @@ Public Class AttendanceLeaveTests
         Dim bob As Long = AddEmployee("E2", "Bob Ray")
         Query("INSERT INTO EmployeeLeave (EMPLOYEE_ID, DateFrom, DateTo, TotalDays, Reason) VALUES (@p0, '2024-04-29', '2024-05-02', 4, 'Sick'), (@p1, '2024-05-10', '2024-05-10', 1, 'Errand'), (@p1, '2024-06-03', '2024-06-04', 2, 'Trip')", ann, bob)
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem9.PerformClick()
+        Forms.frmMDIParent.ListOfAvailedLeave.PerformClick()
         Dim form = OpenForm(Of frmListOfAvailedLeave1)()
         Assert.Same(Forms.frmMDIParent, form.MdiParent)
         form.dtpFrom.Value = #5/1/2024#
@@ -84,13 +84,13 @@ Public Class AttendanceLeaveTests
     Public Sub AMissingEmployeeIsFlaggedAndNothingIsSaved()
         AddEmployee("E1", "Ann Lee")
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem13.PerformClick()
+        Forms.frmMDIParent.ManualAttendance.PerformClick()
         Dim attendance = OpenForm(Of frmManualAttendance1)()
         Assert.Null(AnswerMsgBox(Sub() attendance.btnSave.PerformClick()))
         Assert.Equal("Mandatory field.", attendance.ErrorProvider1.GetError(attendance.cmbEmployee))
         attendance.btnReset.PerformClick()
         Assert.Equal("", attendance.ErrorProvider1.GetError(attendance.cmbEmployee))
-        Forms.frmMDIParent.BarButtonItem8.PerformClick()
+        Forms.frmMDIParent.LeaveManagement.PerformClick()
         Dim leave = OpenForm(Of frmLeave1)()
         leave.txtReason.Text = "Sick"
         Assert.Null(AnswerMsgBox(Sub() leave.btnSave.PerformClick()))
@@ -102,7 +102,7 @@ Public Class AttendanceLeaveTests
     <Fact>
     Public Sub EveryOtherButtonAndMenuItemOpensTheScreens()
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem7.PerformClick()
+        Forms.frmMDIParent.AttendanceList.PerformClick()
         Assert.Same(Forms.frmMDIParent, OpenForm(Of frmAttendanceList1)().MdiParent)
         Forms.frmMDIParent.Close()
         Program.Classic = True

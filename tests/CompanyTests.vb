@@ -186,7 +186,7 @@ Public Class CompanyTests
     <Fact>
     Public Sub WhatTheFolderButtonsSaveAppearsInEmployeeDetailsAfterRefresh()
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem1.PerformClick()
+        Forms.frmMDIParent.EmployeeDetails.PerformClick()
         Dim employee = OpenForm(Of frmEmployeeDetails1)()
         employee.btnDepartment.PerformClick()
         Dim department = OpenForm(Of frmDepartment1)()

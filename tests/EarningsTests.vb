@@ -29,7 +29,7 @@ Public Class EarningsTests
     Public Sub OvertimeIsSavedWithMinutesComputedFromStartAndEnd()
         Dim bob = AddTwoEmployees()
         SignIn("admin", "admin")
-        Dim form = Opened(Of frmOvertime1)(Sub() Forms.frmMDIParent.BarButtonItem10.PerformClick(), Forms.frmMDIParent)
+        Dim form = Opened(Of frmOvertime1)(Sub() Forms.frmMDIParent.OvertimeEarnings.PerformClick(), Forms.frmMDIParent)
         form.cmbEmployee.SelectedValue = bob
         form.dtpDate.Value = Day
         form.dtpStartTime.Value = Today.AddHours(17)
@@ -49,7 +49,7 @@ Public Class EarningsTests
         Query("INSERT INTO Overtime (EMPLOYEE_ID, EnrollDate, Overtime_Mins, OvertimeRate) VALUES (@p0, @p1, 150, 12), (@p0, @p2, 30, 20), (@p0, @p3, 60, 50), (@p0, @p4, 60, 7)",
               ann, Day, Day.AddDays(5), Day.AddMonths(1), Today)
         SignIn("admin", "admin")
-        Dim form = Opened(Of frmListOfOvertimeEarnings1)(Sub() Forms.frmMDIParent.BarButtonItem11.PerformClick(), Forms.frmMDIParent)
+        Dim form = Opened(Of frmListOfOvertimeEarnings1)(Sub() Forms.frmMDIParent.OvertimeList.PerformClick(), Forms.frmMDIParent)
         Assert.Equal("Total: 7.00", form.lblTotal.Text)
         form.dtpFrom.Value = Day
         form.dtpTo.Value = Day.AddDays(5)
@@ -148,7 +148,7 @@ Public Class EarningsTests
     <Fact>
     Public Sub CashAdvanceListShowsTheRangeAndItsTotal()
         SeedAmounts("INSERT INTO CashAdvance (EMPLOYEE_ID, EnrollDate, Remarks, Amount) VALUES (@p0, @p1, 'Rent', @p2)")
-        Dim form = Opened(Of frmListOfCashAdvance)(Sub() Forms.frmMDIParent1.ListOfAllowancesToolStripMenuItem1.PerformClick(), Forms.frmMDIParent1)
+        Dim form = Opened(Of frmListOfCashAdvance)(Sub() Forms.frmMDIParent1.ListOfCashAdvanceToolStripMenuItem.PerformClick(), Forms.frmMDIParent1)
         AssertRangeAndTotal(form.dtpFrom, form.dtpTo, form.btnSearch, form.DataGridView1, form.lblTotal)
         Assert.Equal("Rent", form.DataGridView1.Rows(0).Cells("Remarks").Value)
     End Sub

@@ -24,7 +24,7 @@ Public Class EmployeeScreensTests
         AddEmployee("E1", "Alice Smith")
         AddEmployee("E2", "Bob Jones")
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem2.PerformClick()
+        Forms.frmMDIParent.EmployeeList.PerformClick()
         Dim list = OpenForm(Of frmEmployeeList)()
         Assert.Same(Forms.frmMDIParent, list.MdiParent)
         Dim shown = Function() String.Join(";", list.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(
@@ -74,7 +74,7 @@ Public Class EmployeeScreensTests
     Public Sub MoreDetailsSavesTheEmployeesQidAndUpdatesIt()
         Dim id As Long = AddEmployee("E3", "Dana White")
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem2.PerformClick()
+        Forms.frmMDIParent.EmployeeList.PerformClick()
         OpenFromList("Dana").btnAddmoredetails.PerformClick()
         Dim more = OpenForm(Of frmMoreUserDetails)()
         Assert.Same(Forms.frmMDIParent, more.MdiParent)
@@ -95,7 +95,7 @@ Public Class EmployeeScreensTests
     <Fact>
     Public Sub MoreDetailsNeedsASavedEmployeeAndAQidNumber()
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem1.PerformClick()
+        Forms.frmMDIParent.EmployeeDetails.PerformClick()
         OpenForm(Of frmEmployeeDetails1)().btnAddmoredetails.PerformClick()
         Dim more = OpenForm(Of frmMoreUserDetails)()
         more.txtQIDNumber.Text = "Q-1"
@@ -118,7 +118,7 @@ Public Class EmployeeScreensTests
         attend(id, "2024-02-28", "08:00", "16:00")
         attend(other, "2024-03-06", "08:00", "16:00")
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem6.PerformClick()
+        Forms.frmMDIParent.AttendanceCard.PerformClick()
         Dim card = OpenForm(Of frmAttendanceCard1)()
         Assert.Same(Forms.frmMDIParent, card.MdiParent)
         card.cmbEmployee.SelectedValue = id
@@ -133,7 +133,7 @@ Public Class EmployeeScreensTests
     <Fact>
     Public Sub AttendanceCardNeedsAnEmployee()
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem6.PerformClick()
+        Forms.frmMDIParent.AttendanceCard.PerformClick()
         Dim card = OpenForm(Of frmAttendanceCard1)()
         card.btnSearch.PerformClick()
         Assert.Equal("Mandatory field.", card.ErrorProvider1.GetError(card.cmbEmployee))

@@ -14,7 +14,7 @@ Public Class PayrollTests
         Query("INSERT INTO CashAdvance (EMPLOYEE_ID, EnrollDate, Amount) VALUES (@p0, '2024-01-15', 300), (@p0, '2024-02-02', 400)", ann)
         Query("INSERT INTO Attendance (EMPLOYEE_ID, AttendanceDate) VALUES (@p0, '2024-01-02'), (@p0, '2024-01-02'), (@p0, '2024-01-03'), (@p0, '2024-01-04'), (@p0, '2024-02-01'), (@p1, '2024-01-05')", ann, bob)
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem12.PerformClick()
+        Forms.frmMDIParent.Payroll.PerformClick()
         Dim form = OpenForm(Of frmPayroll1)()
         form.cmbEmployee.SelectedValue = ann
         form.dtpFrom.Value = #1/1/2024#
@@ -69,7 +69,7 @@ Public Class PayrollTests
         Query("INSERT INTO Payroll (EMPLOYEE_ID, SalaryDate, SalaryDateFrom, SalaryDateTo, BasicSalary, Overtime, Allowances, Bonus, GrossPay, Deduction, CashAdvance, IncomeTAX, FinalSalary, TotalPresentDays)" &
               " VALUES (@p0, '2024-02-05', '2024-01-01', '2024-01-31', 3000, 35, 250, 150, 3435, 100, 300, 80, 2955, 3), (@p1, '2024-02-05', '2024-01-01', '2024-01-31', 1, 1, 1, 1, 1, 1, 1, 1, 1, 1)", ann, bob)
         SignIn("admin", "admin")
-        Forms.frmMDIParent.btyPayslip.PerformClick()
+        Forms.frmMDIParent.Payslip.PerformClick()
         Dim form = OpenForm(Of frmPayslip1)()
         form.cmbPayroll.SelectedValue = 1
         form.btnShow.PerformClick()
@@ -96,7 +96,7 @@ Public Class PayrollTests
         Assert.Equal(0, form.DataGridView1.Rows.Count)
     End Sub
 
-    ''' <summary>Opens a report from the menu window (with a range, searches January 2024) and returns the dsPayroll table it shows.</summary>
+    ''' <summary>Opens a report from the menu window (with a range, searches January 2024) and returns the rows of the dsPayroll table it shows.</summary>
     Private Function OpenReport(Of T As Form)(item As ToolStripMenuItem, tableName As String, Optional ranged As Boolean = True) As DataRow()
         item.PerformClick()
         Dim form As Form = OpenForm(Of T)()
@@ -133,7 +133,7 @@ Public Class PayrollTests
         Dim ann As Long = AddEmployee("E1", "Ann Lee")
         Query("INSERT INTO Attendance (EMPLOYEE_ID, AttendanceDate, TimeIn, TimeOut) VALUES (@p0, '2024-01-02', '2024-01-02 08:00', '2024-01-02 16:30'), (@p0, '2024-02-01', '2024-02-01 08:00', NULL)", ann)
         SignInClassic()
-        Dim r = OpenReport(Of frmReportAttendance)(Forms.frmMDIParent1.AttendanceToolStripMenuItem1, "AttendanceSummary").Single()
+        Dim r = OpenReport(Of frmReportAttendance)(Forms.frmMDIParent1.AttendanceReportToolStripMenuItem, "AttendanceSummary").Single()
         Assert.Equal("E1|Ann Lee|Shift E1|Dept E1", String.Join("|", r("EMP_CODE"), r("EmployeesName"), r("ShiftName"), r("DepartmentName")))
         Assert.Equal({#1/2/2024#, #1/2/2024 8:00:00 AM#, #1/2/2024 4:30:00 PM#}, {r("AttendanceDate"), r("TimeIn"), r("TimeOut")})
     End Sub

@@ -62,8 +62,7 @@ Public Class StartTests
         Pump(1500)
         Dim toasts = Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "ToastForm").ToList()
         Assert.Single(toasts)
-        Dim texts As String = String.Join("|", toasts(0).Controls.Cast(Of Control).Select(Function(c) c.Text))
-        Assert.Contains("Employee name = Soon Expiring", texts)
+        Assert.Contains("Employee name = Soon Expiring", String.Join("|", toasts(0).Controls.Cast(Of Control).Select(Function(c) c.Text)))
         Assert.Contains("QataID Expiry Alart", toasts(0).Text)
     End Sub
 
@@ -86,7 +85,7 @@ Public Class StartTests
         Query("INSERT INTO Designation (DesignationName) VALUES ('Clerk')")
         Query("INSERT INTO WorkingHours (ShiftName, TimeIn, TimeOut) VALUES ('Day', '08:00', '16:00')")
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem1.PerformClick()
+        Forms.frmMDIParent.EmployeeDetails.PerformClick()
         Dim form = OpenForm(Of frmEmployeeDetails1)()
         Assert.Same(Forms.frmMDIParent, form.MdiParent)
         FillEmployee(form, "2500")
@@ -130,9 +129,9 @@ Public Class StartTests
     <Fact>
     Public Sub CloseAllWindowsClosesEveryChildInBothWindows()
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem1.PerformClick()
+        Forms.frmMDIParent.EmployeeDetails.PerformClick()
         Assert.Single(Forms.frmMDIParent.MdiChildren)
-        Forms.frmMDIParent.BarButtonItem4.PerformClick()
+        Forms.frmMDIParent.CaptionBarCloseAllWindows.PerformClick()
         Assert.Empty(Forms.frmMDIParent.MdiChildren)
         Forms.frmMDIParent.Close()
         Assert.True(Forms.frmLogIn.Visible)
@@ -148,7 +147,7 @@ Public Class StartTests
     Public Sub LogOutReturnsToSignInAndClosingSignInEndsTheProgram()
         Program.Classic = True
         SignIn("admin", "admin")
-        Forms.frmMDIParent1.PrintSetupToolStripMenuItem.PerformClick()
+        Forms.frmMDIParent1.LogOutToolStripMenuItem.PerformClick()
         Pump()
         Assert.True(Forms.frmLogIn.Visible)
         Assert.False(Forms.frmMDIParent1.Visible)

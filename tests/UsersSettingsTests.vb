@@ -7,7 +7,7 @@ Public Class UsersSettingsTests
     <Fact>
     Public Sub ApplicationUserSavedFromTheRibbonCanSignIn()
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem14.PerformClick()
+        Forms.frmMDIParent.UserSetting.PerformClick()
         Dim form = OpenForm(Of frmApplicationUser1)()
         Assert.Same(Forms.frmMDIParent, form.MdiParent)
         form.txtFullName.Text = "John Smith"
@@ -30,7 +30,7 @@ Public Class UsersSettingsTests
     Public Sub ApplicationUserRowLoadsFromTheMenuForUpdate()
         Program.Classic = True
         SignIn("admin", "admin")
-        Forms.frmMDIParent1.OptionsToolStripMenuItem.PerformClick()
+        Forms.frmMDIParent1.ApplicationUserToolStripMenuItem.PerformClick()
         Dim form = OpenForm(Of frmApplicationUser1)()
         Assert.Same(Forms.frmMDIParent1, form.MdiParent)
         Dim stored As String = Query("SELECT Password FROM ApplicationUser").Rows(0)(0)
@@ -49,7 +49,7 @@ Public Class UsersSettingsTests
     <Fact>
     Public Sub ApplicationUserFlagsEmptyMandatoryFields()
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem14.PerformClick()
+        Forms.frmMDIParent.UserSetting.PerformClick()
         Dim form = OpenForm(Of frmApplicationUser1)()
         form.txtFullName.Text = "No Type"
         form.txtUserName.Text = "notype"
@@ -77,7 +77,7 @@ Public Class UsersSettingsTests
         form.txtConfirmPassword.Text = "n3w"
         Assert.Equal("Password has been changed successfully.", AnswerMsgBox(Sub() form.btnSave.PerformClick()))
         Assert.NotEqual("n3w", Query("SELECT Password FROM ApplicationUser").Rows(0)(0))
-        Forms.frmMDIParent1.PrintSetupToolStripMenuItem.PerformClick()
+        Forms.frmMDIParent1.LogOutToolStripMenuItem.PerformClick()
         Pump()
         Assert.Equal("Invalid user name or password.", SignIn("admin", "admin"))
         Assert.Null(SignIn("admin", "n3w"))
@@ -109,7 +109,7 @@ Public Class UsersSettingsTests
         Try
             SetSettings(testValues)
             SignIn("admin", "admin")
-            Forms.frmMDIParent.BarButtonItem5.PerformClick()
+            Forms.frmMDIParent.ApplicationSetting.PerformClick()
             Dim form = OpenForm(Of frmSetting)()
             Assert.Equal(testValues(2), form.txtDatabase.Text)
             form.txtServer.Text = "127.0.0.1"
@@ -135,7 +135,7 @@ Public Class UsersSettingsTests
     <Fact>
     Public Sub ApplicationSettingFlagsEmptyMandatoryFields()
         SignIn("admin", "admin")
-        Forms.frmMDIParent.BarButtonItem5.PerformClick()
+        Forms.frmMDIParent.ApplicationSetting.PerformClick()
         Dim form = OpenForm(Of frmSetting)()
         Dim database As String = MySettings.Default.Database
         form.txtDatabase.Text = ""
