@@ -39,7 +39,7 @@ Partial Class frmEmployeeDetails1
         Me.Label19 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label18 = New System.Windows.Forms.Label()
-        Me.txtDepartment = New System.Windows.Forms.Label()
+        Me.lblDepartment = New System.Windows.Forms.Label()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.dtpDateOfCommencement = New System.Windows.Forms.DateTimePicker()
@@ -77,7 +77,7 @@ Partial Class frmEmployeeDetails1
         Me.Label25 = New System.Windows.Forms.Label()
         Me.txtBasicSalary = New System.Windows.Forms.TextBox()
         Me.Label26 = New System.Windows.Forms.Label()
-        Me.dptPassportexpiry = New System.Windows.Forms.DateTimePicker()
+        Me.dtpPassportExpiry = New System.Windows.Forms.DateTimePicker()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.Label28 = New System.Windows.Forms.Label()
         Me.Label29 = New System.Windows.Forms.Label()
@@ -292,15 +292,15 @@ Partial Class frmEmployeeDetails1
         Me.Label18.TabIndex = 97
         Me.Label18.Text = "Job Title"
         '
-        'txtDepartment
+        'lblDepartment
         '
-        Me.txtDepartment.AutoSize = True
-        Me.txtDepartment.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtDepartment.Location = New System.Drawing.Point(432, 329)
-        Me.txtDepartment.Name = "txtDepartment"
-        Me.txtDepartment.Size = New System.Drawing.Size(93, 21)
-        Me.txtDepartment.TabIndex = 96
-        Me.txtDepartment.Text = "Department"
+        Me.lblDepartment.AutoSize = True
+        Me.lblDepartment.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDepartment.Location = New System.Drawing.Point(432, 329)
+        Me.lblDepartment.Name = "lblDepartment"
+        Me.lblDepartment.Size = New System.Drawing.Size(93, 21)
+        Me.lblDepartment.TabIndex = 96
+        Me.lblDepartment.Text = "Department"
         '
         'Label16
         '
@@ -678,15 +678,15 @@ Partial Class frmEmployeeDetails1
         Me.Label26.TabIndex = 117
         Me.Label26.Text = "Passport Expiry "
         '
-        'dptPassportexpiry
+        'dtpPassportExpiry
         '
-        Me.dptPassportexpiry.CustomFormat = "yyyy-MM-dd"
-        Me.dptPassportexpiry.Font = New System.Drawing.Font("Segoe UI", 11.25!)
-        Me.dptPassportexpiry.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        Me.dptPassportexpiry.Location = New System.Drawing.Point(175, 423)
-        Me.dptPassportexpiry.Name = "dptPassportexpiry"
-        Me.dptPassportexpiry.Size = New System.Drawing.Size(195, 27)
-        Me.dptPassportexpiry.TabIndex = 116
+        Me.dtpPassportExpiry.CustomFormat = "yyyy-MM-dd"
+        Me.dtpPassportExpiry.Font = New System.Drawing.Font("Segoe UI", 11.25!)
+        Me.dtpPassportExpiry.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpPassportExpiry.Location = New System.Drawing.Point(175, 423)
+        Me.dtpPassportExpiry.Name = "dtpPassportExpiry"
+        Me.dtpPassportExpiry.Size = New System.Drawing.Size(195, 27)
+        Me.dtpPassportExpiry.TabIndex = 116
         '
         'Label27
         '
@@ -860,7 +860,7 @@ Partial Class frmEmployeeDetails1
         Me.Controls.Add(Me.btnSave)
         Me.Controls.Add(Me.btnClose)
         Me.Controls.Add(Me.Label26)
-        Me.Controls.Add(Me.dptPassportexpiry)
+        Me.Controls.Add(Me.dtpPassportExpiry)
         Me.Controls.Add(Me.Label25)
         Me.Controls.Add(Me.txtBasicSalary)
         Me.Controls.Add(Me.PictureBox1)
@@ -876,7 +876,7 @@ Partial Class frmEmployeeDetails1
         Me.Controls.Add(Me.Label19)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.Label18)
-        Me.Controls.Add(Me.txtDepartment)
+        Me.Controls.Add(Me.lblDepartment)
         Me.Controls.Add(Me.Label16)
         Me.Controls.Add(Me.Label15)
         Me.Controls.Add(Me.dtpDateOfCommencement)
@@ -945,7 +945,7 @@ Partial Class frmEmployeeDetails1
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label18 As System.Windows.Forms.Label
-    Friend WithEvents txtDepartment As System.Windows.Forms.Label
+    Friend WithEvents lblDepartment As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents dtpDateOfCommencement As System.Windows.Forms.DateTimePicker
@@ -983,7 +983,7 @@ Partial Class frmEmployeeDetails1
     Friend WithEvents Label25 As System.Windows.Forms.Label
     Friend WithEvents txtBasicSalary As System.Windows.Forms.TextBox
     Friend WithEvents Label26 As System.Windows.Forms.Label
-    Friend WithEvents dptPassportexpiry As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpPassportExpiry As System.Windows.Forms.DateTimePicker
     Friend WithEvents Label27 As System.Windows.Forms.Label
     Friend WithEvents Label28 As System.Windows.Forms.Label
     Friend WithEvents Label29 As System.Windows.Forms.Label

@@ -34,7 +34,7 @@ Public Class frmEmployeeDetails1
                   & "', '" & dbUtilities.str_repl(txtMobileNumber.Text) _
                   & "', '" & Format(dtpDateOfBirth.Value, "yyyy-MM-dd") _
                   & "', '" & dbUtilities.str_repl(txtPassportNo.Text) _
-                  & "', '" & Format(dptPassportexpiry.Value, "yyyy-MM-dd") _
+                  & "', '" & Format(dtpPassportExpiry.Value, "yyyy-MM-dd") _
                   & "', '" & dbUtilities.str_repl(cmbGender.Text) _
                   & "', '" & dbUtilities.str_repl(cmbMaritalStatus.Text) _
                   & "', '" & dbUtilities.str_repl(txtJobTitle.Text) _
@@ -79,7 +79,7 @@ Public Class frmEmployeeDetails1
                   & "',   " _
                   & " DateOfBirth= '" & Format(dtpDateOfBirth.Value, "yyyy-MM-dd") _
                   & "' , PassportNo='" & dbUtilities.str_repl(txtPassportNo.Text) _
-                  & "', PassportExpiry= '" & Format(dptPassportexpiry.Value, "yyyy-MM-dd") _
+                  & "', PassportExpiry= '" & Format(dtpPassportExpiry.Value, "yyyy-MM-dd") _
                   & "' , Gender='" & dbUtilities.str_repl(cmbGender.Text) _
                   & "', MaritalStatus='" & dbUtilities.str_repl(cmbMaritalStatus.Text) _
                   & "', JobTitle='" & dbUtilities.str_repl(txtJobTitle.Text) _
@@ -133,24 +133,21 @@ Public Class frmEmployeeDetails1
     Private Sub UploadEmployeeImages(EMPLOYEE_ID As Double)
         Dim PhotoFile() As Byte
         Dim ms As New MemoryStream()
-        Dim len As UInt32
         Dim FilePath As String = Application.StartupPath & "\Upload\Employee\"
         If (Not Directory.Exists(FilePath)) Then
             Directory.CreateDirectory(FilePath)
         End If
         File.Delete(FilePath & "\" & EMPLOYEE_ID.ToString & fileExtension)
-        Dim strPathCSV As String = FilePath & "\" & OpenFileDialog1.SafeFileName
 
         PictureBox1.Image.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
         PhotoFile = ms.ToArray()
-        len = ms.Length
         ms.Close()
         Using cn As New MySqlConnection(dbUtilities.CnString)
             cn.Open()
-            Dim sql As String = "UPDATE Employee_Information SET PHOTO_FILE_NAME=@CompanyLogo WHERE EMPLOYEE_ID=" & EMPLOYEE_ID & " "
+            Dim sql As String = "UPDATE Employee_Information SET PHOTO_FILE_NAME=@PhotoFile WHERE EMPLOYEE_ID=" & EMPLOYEE_ID & " "
 
             Using cm As New MySqlCommand(sql, cn)
-                cm.Parameters.AddWithValue("@CompanyLogo", PhotoFile)
+                cm.Parameters.AddWithValue("@PhotoFile", PhotoFile)
                 cm.ExecuteNonQuery()
             End Using
             cn.Close()
@@ -170,7 +167,7 @@ Public Class frmEmployeeDetails1
         txtMobileNumber.Text = ""
         dtpDateOfBirth.Value = Now
         txtPassportNo.Text = ""
-        dptPassportexpiry.Value = Now
+        dtpPassportExpiry.Value = Now
         cmbGender.Text = ""
         cmbMaritalStatus.Text = ""
         txtJobTitle.Text = ""

@@ -50,7 +50,7 @@ Public Class frmEmployeeList
             .txtEmailID.Text = row("Email").ToString()
             .chkActive.Checked = row("ACTIVE_ACCOUNT").ToString() = "Y"
             SetDate(.dtpDateOfBirth, row("DateOfBirth"))
-            SetDate(.dptPassportexpiry, row("PassportExpiry"))
+            SetDate(.dtpPassportExpiry, row("PassportExpiry"))
             SetDate(.dtpDateOfCommencement, row("DateOfCommencement"))
             If row("BasicSalary").ToString() <> "" Then .txtBasicSalary.Text = dbUtilities.Decrypt(dbUtilities.Base64Decode(row("BasicSalary")))
             If Not IsDBNull(row("PHOTO_FILE_NAME")) Then .PictureBox1.Image = Image.FromStream(New MemoryStream(CType(row("PHOTO_FILE_NAME"), Byte())))
