@@ -11,8 +11,7 @@ Public Class frmChangePassword
         ElseIf txtConfirmPassword.Text = "" Then
             ErrorProvider1.SetError(txtConfirmPassword, "Mandatory field.")
         Else
-            Dim userName As String = frmLogIn.txtUserName.Text
-            Dim user As DataRow = dbUtilities.FindUser(userName, txtCurrentPassword.Text)
+            Dim user As DataRow = dbUtilities.FindUser(frmLogIn.txtUserName.Text, txtCurrentPassword.Text)
             If user Is Nothing Then
                 MsgBox("The current password is not correct.", vbOKOnly + vbExclamation, "Change Password")
             ElseIf txtNewPassword.Text <> txtConfirmPassword.Text Then

@@ -58,7 +58,7 @@ Friend Module TestSupport
         Query("INSERT INTO Employee_Information (EMP_CODE, EmployeesName, MobileNumber, DEP_ID, DESG_ID, ShiftID, ACTIVE_ACCOUNT, BasicSalary) " &
               "VALUES (@p0, @p1, '555', (SELECT MAX(DEP_ID) FROM Department), (SELECT MAX(DESG_ID) FROM Designation), (SELECT MAX(ShiftID) FROM WorkingHours), 'Y', @p2)",
               code, name, dbUtilities.Base64Encode(dbUtilities.Encrypt(salary)))
-        Return CLng(Query("SELECT MAX(EMPLOYEE_ID) AS ID FROM Employee_Information").Rows(0)("ID"))
+        Return Query("SELECT MAX(EMPLOYEE_ID) AS ID FROM Employee_Information").Rows(0)("ID")
     End Function
 
     ''' <summary>Lets the UI handle what is queued, for the given time.</summary>
@@ -81,7 +81,7 @@ Friend Module TestSupport
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If f.GetType().Name = "MessageBoxForm" Then
-                        text = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                        text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                         f.Close()
                     End If
                 Next

@@ -85,8 +85,8 @@ Namespace DevExpress.XtraBars.ToastNotifications
 
         ''' <summary>Callable from any thread: copies the texts now and shows a ToastForm on the UI thread.</summary>
         Public Sub ShowNotification(notification As IToastNotificationProperties)
-            Dim h = notification.Header, b = notification.Body, b2 = notification.Body2
-            ui.Post(Sub(state) Call New ToastForm(h, b, b2).Show(), Nothing)
+            Dim header = notification.Header, body = notification.Body, body2 = notification.Body2
+            ui.Post(Sub(state) Call New ToastForm(header, body, body2).Show(), Nothing)
         End Sub
     End Class
 
@@ -104,8 +104,8 @@ Namespace DevExpress.XtraBars.ToastNotifications
             Controls.Add(New Label With {.Name = "lblBody", .Text = body, .Dock = DockStyle.Top, .Height = 55, .Padding = New Padding(6),
                                          .Font = New Font(Font, FontStyle.Bold)})
             Dim shown = Application.OpenForms.OfType(Of ToastForm)().Count()
-            Dim wa = Screen.PrimaryScreen.WorkingArea
-            Location = New Point(wa.Right - Width - 8, Math.Max(wa.Top, wa.Bottom - (Height + 4) * (shown + 1)))
+            Dim workingArea = Screen.PrimaryScreen.WorkingArea
+            Location = New Point(workingArea.Right - Width - 8, Math.Max(workingArea.Top, workingArea.Bottom - (Height + 4) * (shown + 1)))
         End Sub
     End Class
 

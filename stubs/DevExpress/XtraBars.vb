@@ -156,7 +156,7 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Private Shared Function MakeButton(it As BarItem) As Button
-            Dim b As New Button With {.AutoSize = True, .Name = it.Name, .Tag = it, .Image = it.ImageOptions.Image,
+            Dim b As New Button With {.AutoSize = True, .Name = it.Name, .Image = it.ImageOptions.Image,
                                       .TextImageRelation = TextImageRelation.ImageBeforeText}
             it.Bind(b, it.Name)
             AddHandler b.Click, Sub(s, e) it.PerformClick()
@@ -179,7 +179,7 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Private Sub AddLabel(it As BarItem)
-            Dim l As New Label With {.AutoSize = True, .Name = it.Name, .Tag = it, .Margin = New Padding(6, 5, 12, 0)}
+            Dim l As New Label With {.AutoSize = True, .Name = it.Name, .Margin = New Padding(6, 5, 12, 0)}
             it.Bind(l, "")
             flow.Controls.Add(l)
         End Sub
