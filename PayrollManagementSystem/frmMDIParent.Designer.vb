@@ -35,7 +35,7 @@ Partial Class frmMDIParent
         Me.EmployeeDetails = New DevExpress.XtraBars.BarButtonItem()
         Me.EmployeeList = New DevExpress.XtraBars.BarButtonItem()
         Me.CloseAllWindows = New DevExpress.XtraBars.BarButtonItem()
-        Me.BarStaticItem1 = New DevExpress.XtraBars.BarStaticItem()
+        Me.WelcomeStatus = New DevExpress.XtraBars.BarStaticItem()
         Me.ApplicationSetting = New DevExpress.XtraBars.BarButtonItem()
         Me.AttendanceCard = New DevExpress.XtraBars.BarButtonItem()
         Me.AttendanceList = New DevExpress.XtraBars.BarButtonItem()
@@ -80,7 +80,7 @@ Partial Class frmMDIParent
         Me.RibbonControl.CaptionBarItemLinks.Add(Me.LogOut)
         Me.RibbonControl.CaptionBarItemLinks.Add(Me.CaptionBarCloseAllWindows)
         Me.RibbonControl.ExpandCollapseItem.Id = 0
-        Me.RibbonControl.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.LogOut, Me.CaptionBarCloseAllWindows, Me.RibbonControl.ExpandCollapseItem, Me.RibbonControl.SearchEditItem, Me.CompanyDetails, Me.ShiftManagement, Me.DepartmentInformation, Me.DesignationInformation, Me.SkinDropDownButtonItem1, Me.SkinPaletteDropDownButtonItem1, Me.EmployeeDetails, Me.EmployeeList, Me.CloseAllWindows, Me.BarStaticItem1, Me.ApplicationSetting, Me.AttendanceCard, Me.AttendanceList, Me.LeaveManagement, Me.ListOfAvailedLeave, Me.OvertimeEarnings, Me.OvertimeList, Me.Payroll, Me.Payslip, Me.BarStaticItem2, Me.ManualAttendance, Me.UserSetting})
+        Me.RibbonControl.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.LogOut, Me.CaptionBarCloseAllWindows, Me.RibbonControl.ExpandCollapseItem, Me.RibbonControl.SearchEditItem, Me.CompanyDetails, Me.ShiftManagement, Me.DepartmentInformation, Me.DesignationInformation, Me.SkinDropDownButtonItem1, Me.SkinPaletteDropDownButtonItem1, Me.EmployeeDetails, Me.EmployeeList, Me.CloseAllWindows, Me.WelcomeStatus, Me.ApplicationSetting, Me.AttendanceCard, Me.AttendanceList, Me.LeaveManagement, Me.ListOfAvailedLeave, Me.OvertimeEarnings, Me.OvertimeList, Me.Payroll, Me.Payslip, Me.BarStaticItem2, Me.ManualAttendance, Me.UserSetting})
         Me.RibbonControl.Location = New System.Drawing.Point(0, 0)
         Me.RibbonControl.MaxItemId = 33
         Me.RibbonControl.Name = "RibbonControl"
@@ -181,10 +181,10 @@ Partial Class frmMDIParent
         Me.CloseAllWindows.ImageOptions.LargeImage = CType(resources.GetObject("CloseAllWindows.ImageOptions.LargeImage"), System.Drawing.Image)
         Me.CloseAllWindows.Name = "CloseAllWindows"
         '
-        'BarStaticItem1
+        'WelcomeStatus
         '
-        Me.BarStaticItem1.Id = 15
-        Me.BarStaticItem1.Name = "BarStaticItem1"
+        Me.WelcomeStatus.Id = 15
+        Me.WelcomeStatus.Name = "WelcomeStatus"
         '
         'ApplicationSetting
         '
@@ -373,7 +373,7 @@ Partial Class frmMDIParent
         '
         'RibbonStatusBar
         '
-        Me.RibbonStatusBar.ItemLinks.Add(Me.BarStaticItem1)
+        Me.RibbonStatusBar.ItemLinks.Add(Me.WelcomeStatus)
         Me.RibbonStatusBar.ItemLinks.Add(Me.BarStaticItem2)
         Me.RibbonStatusBar.Location = New System.Drawing.Point(0, 521)
         Me.RibbonStatusBar.Name = "RibbonStatusBar"
@@ -438,7 +438,7 @@ Partial Class frmMDIParent
     Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents CaptionBarCloseAllWindows As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
-    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents WelcomeStatus As DevExpress.XtraBars.BarStaticItem
     Friend WithEvents RepositoryItemHypertextLabel1 As DevExpress.XtraEditors.Repository.RepositoryItemHypertextLabel
     Friend WithEvents RepositoryItemHypertextLabel2 As DevExpress.XtraEditors.Repository.RepositoryItemHypertextLabel
     Friend WithEvents RepositoryItemHypertextLabel3 As DevExpress.XtraEditors.Repository.RepositoryItemHypertextLabel

@@ -62,7 +62,7 @@ Public Class frmMDIParent
     End Sub
 
     Private Sub frmMDIParent_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.BarStaticItem1.Caption = "Welcome " & My.Settings.userlevel
+        Me.WelcomeStatus.Caption = "Welcome " & My.Settings.userlevel
 
         If My.Settings.userlevel = "Admin" Then
             Me.BackgroundWorker1.RunWorkerAsync()

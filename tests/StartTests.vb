@@ -12,7 +12,7 @@ Public Class StartTests
         Pump()
         Assert.False(Forms.frmLogIn.Visible)
         Assert.True(Forms.frmMDIParent.Visible)
-        Assert.Equal("Welcome Admin", Forms.frmMDIParent.BarStaticItem1.Caption)
+        Assert.Equal("Welcome Admin", Forms.frmMDIParent.WelcomeStatus.Caption)
         Assert.Equal("Admin", MySettings.Default.userlevel)
     End Sub
 
@@ -51,7 +51,7 @@ Public Class StartTests
         Assert.Empty(Application.OpenForms.OfType(Of frmMDIParent))
         Assert.Null(SignIn("admin", "admin"))
         Assert.True(Forms.frmMDIParent.Visible)
-        Assert.Equal("Welcome Admin", Forms.frmMDIParent.BarStaticItem1.Caption)
+        Assert.Equal("Welcome Admin", Forms.frmMDIParent.WelcomeStatus.Caption)
     End Sub
 
     <Fact>
