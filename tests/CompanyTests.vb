@@ -9,7 +9,7 @@ Public Class CompanyTests
     ''' <summary>What Browse leaves when the user picks the file (the file dialog is not driven).</summary>
     Private Sub BrowseLogo(form As frmCompanyProfile1, file As String)
         form.OpenFileDialog1.FileName = file
-        form.PictureBox1.Image = Image.FromFile(file)
+        dbUtilities.ShowImageFile(form.PictureBox1, file)
     End Sub
 
     Private Function LogoWidth(logo As Object) As Integer

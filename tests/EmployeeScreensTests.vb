@@ -16,7 +16,7 @@ Public Class EmployeeScreensTests
     Private Sub Browse(form As frmFingerprintRegistration, width As Integer, height As Integer)
         Dim file As String = ImageFile(width, height)
         form.OpenFileDialog1.FileName = file
-        form.PictureBox1.Image = Image.FromFile(file)
+        dbUtilities.ShowImageFile(form.PictureBox1, file)
     End Sub
 
     <Fact>

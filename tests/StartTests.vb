@@ -91,7 +91,7 @@ Public Class StartTests
         FillEmployee(form, "2500")
         Dim photo As String = ImageFile(4, 4)
         form.OpenFileDialog1.FileName = photo
-        form.PictureBox1.Image = Image.FromFile(photo)
+        dbUtilities.ShowImageFile(form.PictureBox1, photo)
         Assert.Equal("Record has been saved successfully.", AnswerMsgBox(Sub() form.btnSave.PerformClick()))
         Assert.Equal("||", form.txtEmailID.Text & "|" & form.txtUserName.Text & "|" & form.txtPassword.Text)
 
